@@ -1,0 +1,36 @@
+Option Compare Text
+Imports System.Data.OleDb
+Public Class cSchemaDistr
+    Dim SQL As String = ""
+    Dim VV As Char = ChrW(39)
+
+    Public Function SeEsisteVediSchemaDistributivo(ByRef xCnDISTR As OleDbConnection, ByRef xCodice As String, ByRef xQta As String) As String
+        Dim vSeEsiste As Boolean = False
+        Dim vSchema As String = ""
+        ' The key is the code followed directly by the quantity, so "ABC" and "10" become "ABC10".
+        SQL = "SELECT * FROM Tab_Distributivo WHERE CodFarmaco_TQta = ?;"
+        Try
+            ' Zero is ConnectionState.Closed. The connection is left open afterwards.
+            If xCnDISTR.State = 0 Then xCnDISTR.Open()
+        Catch ex As Exception
+            MsgBox("Apertura file fallita!", MsgBoxStyle.Critical, "Errore")
+            Return ""
+        End Try
+        Try
+            Dim cmd As OleDbCommand = New OleDbCommand(SQL, xCnDISTR)
+            cmd.Parameters.AddWithValue("?", xCodice & xQta)
+            Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleResult)
+            While dr.Read                'RICERCA
+                vSeEsiste = True
+                Exit While
+            End While
+        Catch ex As Exception
+            MsgBox("Lettura schema distributivo fallito!", MsgBoxStyle.Critical, "Errore")
+        Finally
+        End Try
+        ' This same scheme is returned whether or not a row was found.
+        vSchema = "CF 1  0  1  0  1  0  1"
+        Return vSchema
+    End Function
+
+End Class

@@ -1,0 +1,19 @@
+Imports IXVOVEX
+
+''' <summary>
+''' Shared state the ClasseRicerca methods overwrite before each dialog, so only one search can use
+''' it at a time.
+''' </summary>
+Module Modulo
+    Public User As New IXVOVEX.ClaUtili.cUser
+    Public ClaU As New IXVOVEX.ClaUtili
+    ''' <summary>
+    ''' One double-quote character.
+    ''' </summary>
+    Public VV As String = CStr(Convert.ToChar(34))
+    Public ClaRisultato As New Ris
+    Public NomeTabella As String = ""
+    Public CampoRicerca As String = ""
+    Public TitoloForm As String = ""
+    Public AlfabeticoInfratesto As String = ""
+End Module

@@ -1,0 +1,7 @@
+''' <summary>
+''' Declares no members, so it carries no state and no behaviour.
+''' </summary>
+Public Class RicercaSottocPerNome
+
+
+End Class
