@@ -1,5 +1,5 @@
 Option Compare Text
-Imports System.Data.OleDb
+Imports OleDb
 Public Class cSchemaDistr
     Dim SQL As String = ""
     Dim VV As Char = ChrW(39)

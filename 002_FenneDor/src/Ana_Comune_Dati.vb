@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class Ana_Comune_Dati
 
@@ -158,7 +158,7 @@ Public Class Ana_Comune_Dati
         If Modulo.User.Apri_DB(Modulo.User.CnCL, "Anagrafiche del Comune") = False Then Exit Sub
 
         Try
-            CbCL = New System.Data.OleDb.OleDbCommandBuilder(DaCL)
+            CbCL = New OleDb.OleDbCommandBuilder(DaCL)
             DaCL.UpdateCommand = CbCL.GetUpdateCommand()
             DaCL.DeleteCommand = CbCL.GetDeleteCommand()
             DaCL.Update(DsCL, "AnagraficheCL")

@@ -12,7 +12,7 @@ Partial Public Class Statistica
         ' Returns "0" when the database cannot be opened, and also after a failed query.
         If User.Apri_DB(User.Cn, "Categorie") = False Then Return Conto.ToString
         Try
-            CMD = New Data.OleDb.OleDbCommand(Sel, User.Cn)
+            CMD = New OleDb.OleDbCommand(Sel, User.Cn)
             ' OleDb binds the ? placeholders by position, so these two AddWithValue calls must
             ' stay in the order of the LIKE clauses. The parameter names are ignored. The leading
             ' % matches any key that ends with the category.

@@ -1,5 +1,5 @@
 Imports IXVOVEX
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data.SqlClient
 Imports System.Globalization.CultureInfo
 

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class Elencos
     Public Sub Crea_Elenco_Scomparsi_Txt(ByVal xTitolo_Date As String, ByVal xNomeFile As String, ByRef xUSR As ClaUtili.cUser, ByVal xCCC As String)

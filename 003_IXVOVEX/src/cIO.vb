@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 Public Class cIO
     Private c_SH As New Cla_DaDt

@@ -1,0 +1,68 @@
+Imports System.IO
+
+' Test helpers: a fresh data folder made as the README makes it, and answers to the program's message boxes.
+Public Module Ambiente
+    Public Risposta As DialogResult = DialogResult.OK
+    Public Titoli As New List(Of String)
+    Private WithEvents Orologio As System.Windows.Forms.Timer
+
+    ' Makes ASL.dll and CL.dll from data/*.sql with sqlite3 in a new folder, copies the rest of data/ and makes it the working directory.
+    Public Function NuovaCartella() As String
+        Dim xDati As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "data"))
+        Dim xCartella As String = Path.Combine(Path.GetTempPath(), "ausili-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(xCartella)
+        For Each xFile As String In Directory.GetFiles(xDati)
+            If Not xFile.EndsWith(".dll") Then File.Copy(xFile, Path.Combine(xCartella, Path.GetFileName(xFile)))
+        Next
+        Sqlite(xCartella, "ASL.dll", "ASL.sql")
+        Sqlite(xCartella, "CL.dll", "CL.sql")
+        Environment.CurrentDirectory = xCartella
+        Titoli.Clear()
+        Risposta = DialogResult.OK
+        AvviaRisponditore()
+        Return xCartella
+    End Function
+
+    Public Sub Sqlite(ByVal xCartella As String, ByVal xDb As String, ByVal xSql As String)
+        Dim xInfo As New ProcessStartInfo("sqlite3", """" & xDb & """ "".read " & xSql & """") With {.WorkingDirectory = xCartella, .UseShellExecute = False}
+        Using xP As Process = Process.Start(xInfo)
+            xP.WaitForExit()
+            Assert.AreEqual(0, xP.ExitCode, "sqlite3 " & xSql)
+        End Using
+    End Sub
+
+    ' A new user whose connections ClaP.Pre_Cns has set from connessione.txt.
+    Public Function NuovoUtente() As IXVOVEX.ClaUtili.cUser
+        Dim xUSR As New IXVOVEX.ClaUtili.cUser
+        Dim xClaP As New IXVOVEX.ClaP
+        xClaP.Pre_Cns(xUSR)
+        Return xUSR
+    End Function
+
+    Public Sub Sql(ByVal xUSR As IXVOVEX.ClaUtili.cUser, ByVal xSql As String)
+        xUSR.Apri_DB(xUSR.Cn, "test")
+        Dim xCmd As New OleDb.OleDbCommand(xSql, xUSR.Cn)
+        xCmd.ExecuteNonQuery()
+    End Sub
+
+    Public Function Scalare(ByVal xUSR As IXVOVEX.ClaUtili.cUser, ByVal xSql As String) As String
+        xUSR.Apri_DB(xUSR.Cn, "test")
+        Return New OleDb.OleDbCommand(xSql, xUSR.Cn).ExecuteScalar().ToString
+    End Function
+
+    ' A message box shown on the test's thread gets Risposta; its caption is kept in Titoli.
+    Private Sub AvviaRisponditore()
+        If Orologio Is Nothing Then Orologio = New System.Windows.Forms.Timer With {.Interval = 30}
+        Orologio.Start()
+    End Sub
+
+    Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
+        For Each xForm As Form In Application.OpenForms.Cast(Of Form).ToList
+            If xForm.GetType.Name.Contains("MessageBox") AndAlso xForm.Visible Then
+                Titoli.Add(xForm.Text)
+                xForm.DialogResult = Risposta
+            End If
+        Next
+    End Sub
+End Module
+
