@@ -50,6 +50,38 @@ Public Module Ambiente
         Return New OleDb.OleDbCommand(xSql, xUSR.Cn).ExecuteScalar().ToString
     End Function
 
+    ' The program's main form, shown and loaded in a fresh data folder.
+    Public Function ApriProgramma() As DAusili.fIns
+        NuovaCartella()
+        Dim xF As New DAusili.fIns
+        xF.Show()
+        Application.DoEvents()
+        Return xF
+    End Function
+
+    Public Function Trova(Of T As Control)(ByVal xForm As Form, ByVal xNome As String) As T
+        Return CType(xForm.Controls.Find(xNome, True)(0), T)
+    End Function
+
+    ' A key pressed in a control, as the keyboard raises it.
+    Public Function Tasto(ByVal xControl As Control, ByVal xKey As Keys) As KeyEventArgs
+        Dim xE As New KeyEventArgs(xKey)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xControl, {xE})
+        Application.DoEvents()
+        Return xE
+    End Function
+
+    Public Sub Clic(ByVal xForm As Form, ByVal xNome As String)
+        Dim xC As Control = Trova(Of Control)(xForm, xNome)
+        If TypeOf xC Is Button Then
+            Assert.IsTrue(xC.CanSelect, xNome & " non cliccabile")
+            CType(xC, Button).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xC, {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
+
     ' A message box shown on the test's thread gets Risposta; its caption is kept in Titoli.
     Private Sub AvviaRisponditore()
         If Orologio Is Nothing Then Orologio = New System.Windows.Forms.Timer With {.Interval = 30}

@@ -3,11 +3,14 @@ Option Compare Text
 Partial Public Class fIns
     Inherits System.Windows.Forms.Form
 
-    Private Sub fIns_Disposed(sender As Object, e As System.EventArgs)
+    Private Sub fIns_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
         claIO.ClaIO_Disponi_all_DaDt()
         USR.Disposizione(USR)
     End Sub
-    Private Sub fIns_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fIns_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        USR = New IXVOVEX.ClaUtili.cUser
+        Dim xClaP As New IXVOVEX.ClaP
+        xClaP.Pre_Cns(USR)
 
         ' USR.fbase is assigned before any other step, so the steps that follow already have this
         ' form in USR.

@@ -118,7 +118,8 @@ Partial Public Class fIns
     ''' object fields start as Nothing.
     ''' </summary>
     Dim USR As IXVOVEX.ClaUtili.cUser
-    Dim U As IXVOVEX.ClaUtili
+    Dim ClaU As New IXVOVEX.ClaUtili
+    Dim claIO As New IXVOVEX.cIO
     ''' <summary>
     ''' The As String clause covers both Comodo_CAT and Comodo; only Col is Int32, and it starts at
     ''' 0.
