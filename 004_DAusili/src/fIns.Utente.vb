@@ -256,7 +256,9 @@ Partial Public Class fIns
         Else
             claIO.Insert_Anagrafica(RecAna, USR, "7")
         End If
-        If ChScomparso.Checked Then claIO.Cancella_Movimenti_Scomparso(dDataScomparso.Value, RecAna.CodiceFiscale, USR, List_Mov_Scomparso, False, "7")
+        ' The library moves the date it is handed (ByRef) to the next month: it gets a copy.
+        Dim xScomparso As Date = dDataScomparso.Value
+        If ChScomparso.Checked Then claIO.Cancella_Movimenti_Scomparso(xScomparso, RecAna.CodiceFiscale, USR, List_Mov_Scomparso, False, "7")
         Salva_Categoria()
         Lista_Categorie()
         ButtCancellaAnagrafica.Visible = USR.Se_Ana_Trovata
@@ -273,7 +275,8 @@ Partial Public Class fIns
         dDataScomparso.Visible = ChScomparso.Checked
         List_Mov_Scomparso.Items.Clear()
         List_Mov_Scomparso.Visible = False
-        If ChScomparso.Checked And RecAna.CodiceFiscale <> "" Then claIO.Cancella_Movimenti_Scomparso(dDataScomparso.Value, RecAna.CodiceFiscale, USR, List_Mov_Scomparso, True, "7")
+        Dim xScomparso As Date = dDataScomparso.Value
+        If ChScomparso.Checked And RecAna.CodiceFiscale <> "" Then claIO.Cancella_Movimenti_Scomparso(xScomparso, RecAna.CodiceFiscale, USR, List_Mov_Scomparso, True, "7")
     End Sub
 
     Private Sub tNAutorizzazione_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tNAutorizzazione.KeyDown
