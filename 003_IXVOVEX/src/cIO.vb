@@ -631,7 +631,7 @@ Public Class cIO
 
                 ' LEGGO PREZZO UNITARIO 
                 Try                    ' pu_decimale
-                    xPU = CDec(LeggoPrezzoUnitario(xUSR, xCampoCodice, "7"))
+                    xPU = CDec(LeggoPrezzoUnitario(xUSR, xCampoCodice.Trim, "7"))
                 Catch ex As Exception
                     xPU = 0
                 End Try

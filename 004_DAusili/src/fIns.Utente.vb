@@ -122,6 +122,7 @@ Partial Public Class fIns
         ChAttivoAN.Visible = xCat
         ChNoCODICE.Visible = xCat
         Mostra_Panel_INC()
+        Mostra_Categoria_Scheda()
     End Sub
 
     ' Panel_INC belongs to INCONTINENTE (FATER) and CATETERI STOMIE (SESAT).
@@ -161,6 +162,7 @@ Partial Public Class fIns
         ChAttivoAN.Checked = RecCat.AttivoAN = "S"
         ChNoCODICE.Checked = RecCat.NonCodiceN = "S"
         ButtCancellaCategoria.Visible = True
+        Mostra_Categoria_Scheda()
     End Sub
 
     Private Sub ComboTipoFornitura_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboTipoFornitura.TextChanged

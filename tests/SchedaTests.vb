@@ -1,0 +1,121 @@
+Imports System.IO
+
+' SCHEDA: the card, the stored schede, the printed forms and the movements, through fIns's handlers.
+<TestFixture>
+Public Class SchedaTests
+
+    Private F As DAusili.fIns
+    Private DB As IXVOVEX.ClaUtili.cUser
+
+    Private Function T(ByVal xNome As String) As Control
+        Return Trova(Of Control)(F, xNome)
+    End Function
+
+    ' A patient with a DIABETICO category, MENSILE over 2 periods from MARZO 2026, and two aids, one with a plan.
+    <SetUp>
+    Public Sub Apri()
+        F = ApriProgramma()
+        DB = NuovoUtente()
+        Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, Scomparso, NatoIL) VALUES ('RSS MRA 80A01 H501 U', 'ROSSI MARIO', 'False', '01/01/1980')")
+        Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, TipoFornitura, MesePartenza, Periodi, AttivoAN, NonCodiceN, Quota, NomeScheda) VALUES ('RSS MRA 80A01 H501 UDIABETICO', 'MENSILE', 'MARZO      2026', '2', 'N', 'N', '0', '')")
+        Sql(DB, "INSERT INTO Ausili (Codice, Descrizione, UM, PzConfezione, Valore) VALUES ('A1', 'STRISCE GLICEMIA', 'PZ', '50', '0,50'), ('B2', 'LANCETTE PUNGIDITO', 'PZ', '100', '0,10')")
+        Sql(DB, "INSERT INTO DistrMese (CodFarmaco_TQta, Codice, TQta, Mese1, Mese2) VALUES ('B224', 'B2', '24', '20', '4')")
+        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
+        Clic(F, "ButtUtente")
+        T("tCodiceFiscale").Text = "RSSMRA80A01H501U"
+        Tasto(T("tCodiceFiscale"), Keys.Enter)
+        CType(T("Lista_CAT"), ListBox).SelectedIndex = 0
+        Clic(F, "ButtScheda")
+    End Sub
+
+    <TearDown>
+    Public Sub Chiudi()
+        F.Dispose()
+    End Sub
+
+    Private Sub Riga(ByVal xCodice As String, ByVal xQta As String)
+        T("TCodFarmaco").Text = xCodice
+        Tasto(T("TCodFarmaco"), Keys.Enter)
+        T("TQtaRichiesta").Text = xQta
+        Tasto(T("TQtaRichiesta"), Keys.Enter)
+    End Sub
+
+    <Test>
+    Public Sub Card_StoredFoundByNumberAndRows_AndDeleted()
+        Riga("A1", "100")
+        Riga("B2", "24")
+        Assert.AreEqual("52,40", T("LTotaleScheda").Text)
+        Clic(F, "BSalvaNomeScheda")
+        Assert.AreEqual("1", T("tNomeScheda").Text)
+        Assert.AreEqual("2", Scalare(DB, "SELECT COUNT(*) FROM Schede WHERE NomeScheda = '1'"))
+        ' The plan of B2 at 24 comes with the stored scheda.
+        Dim xDistr As DataGridView = CType(T("DgvDistr"), DataGridView)
+        Assert.AreEqual("B2", xDistr.Rows(0).Cells("CodiceAusilio").Value)
+        Assert.AreEqual("20", xDistr.Rows(0).Cells("MM_01").Value)
+
+        Clic(F, "ButtSchedaVuota")
+        Assert.AreEqual(0, CType(T("DgvScheda"), DataGridView).Rows.Count)
+        T("tNomeScheda").Text = "1"
+        Tasto(T("tNomeScheda"), Keys.Enter)
+        Assert.AreEqual(2, CType(T("DgvScheda"), DataGridView).Rows.Count)
+        Assert.AreEqual("52,40", T("LTotaleScheda").Text)
+
+        Clic(F, "ButtSchedaVuota")
+        Riga("B2", "24")
+        Riga("A1", "100")
+        Assert.IsTrue(CType(T("ListaSH"), ListBox).Items.Cast(Of String).Any(Function(s) s.StartsWith("1 ")), "found by its rows")
+
+        Clic(F, "ButtSalvaScheda")
+        Assert.AreEqual("", Scalare(DB, "SELECT NomeScheda FROM Categorie").Trim)
+        T("tNomeScheda").Text = "1"
+        Clic(F, "ButtSalvaScheda")
+        Assert.AreEqual("1", Scalare(DB, "SELECT NomeScheda FROM Categorie"))
+
+        Tasto(T("tNomeScheda"), Keys.Enter)
+        Risposta = DialogResult.Yes
+        Clic(F, "BDelScheda")
+        Assert.AreEqual("0", Scalare(DB, "SELECT COUNT(*) FROM Schede"))
+    End Sub
+
+    <Test>
+    Public Sub Print_WritesTheFormsAndRecordsTheMonths_OnceEvenWhenRepeated()
+        Riga("A1", "100")
+        Riga("B2", "24")
+        Clic(F, "BSalvaNomeScheda")
+        CType(T("ChStampaAnteprima"), CheckBox).Checked = False
+        Dim xCartella As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim xPrima As Date = Date.Now
+        Clic(F, "ButtStampa")
+        Assert.AreEqual("4", Scalare(DB, "SELECT COUNT(*) FROM Movimenti"))
+        Assert.AreEqual("20|4", Scalare(DB, "SELECT GROUP_CONCAT(Qta, '|') FROM (SELECT Qta FROM Movimenti WHERE Codice = 'B2' ORDER BY CDATE(DataMeseAnno))"))
+        Assert.AreEqual("01/03/2026|MARZO      2026", Scalare(DB, "SELECT DataMeseAnno || '|' || MeseAnno FROM Movimenti WHERE Codice = 'A1' ORDER BY CDATE(DataMeseAnno) LIMIT 1"))
+        Assert.IsTrue(T("Label_Mov_Esiste_2").Visible, "INSERITO!")
+
+        ' The PDF of the default printer (CUPS-PDF) holds the patient, the months and the rows.
+        Dim xTesto As String = ""
+        For i As Integer = 1 To 100
+            Dim xPdf = If(Directory.Exists(xCartella), New DirectoryInfo(xCartella).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= xPrima.AddSeconds(-1)).ToList, New List(Of FileInfo))
+            If xPdf.Count > 0 Then
+                Threading.Thread.Sleep(500)
+                Dim xP As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & xPdf(0).FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                xTesto = xP.StandardOutput.ReadToEnd
+                Exit For
+            End If
+            Threading.Thread.Sleep(200)
+        Next
+        StringAssert.Contains("ROSSI MARIO", xTesto)
+        StringAssert.Contains("MARZO 2026", xTesto)
+        StringAssert.Contains("APRILE 2026", xTesto)
+        StringAssert.Contains("STRISCE GLICEMIA", xTesto)
+
+        ' Printing again asks, and replaces rather than doubles.
+        Risposta = DialogResult.Yes
+        Clic(F, "ButtStampa")
+        Assert.AreEqual("4", Scalare(DB, "SELECT COUNT(*) FROM Movimenti"))
+        Assert.IsTrue(Titoli.Contains("Scelta"), "asked")
+
+        Clic(F, "Button1")
+        Assert.AreEqual("MAGGIO     2026", Scalare(DB, "SELECT MesePartenza FROM Categorie"))
+    End Sub
+
+End Class
