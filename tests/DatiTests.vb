@@ -41,6 +41,8 @@ Public Class DatiTests
         claIO.Select_Anagrafica(xRiletto, USR, "7")
         Assert.AreEqual("VIA ROMA 1", xRiletto.IndirizzoN)
         Assert.IsFalse(claIO.Select_Anagrafica(New ClasRec.cRecANA With {.CodiceFiscale = "XXX"}, USR, "7"))
+        ' Text compares as in Jet: trailing spaces do not count (Insert_Movimento pads TipoCategoria to 30).
+        Assert.AreEqual("1", Scalare(USR, "SELECT COUNT(*) FROM Anagrafiche WHERE Nominativo = 'rossi mario   '"))
         Assert.IsFalse(Titoli.Contains("Errore"))
     End Sub
 

@@ -136,7 +136,7 @@ Partial Public Class fIns
         Dim xEsiste As Boolean = Categoria_Corrente <> "" AndAlso claIO.Se_Mov_Esistente(dData_Mov.Value, USR, RecAna.CodiceFiscale, Categoria_Corrente, "7")
         Label_Mov_Esiste.Visible = xEsiste
         Label_Mov_Esiste_2.Visible = xEsiste
-        If Categoria_Corrente <> "" Then LabelUltimaFornitura.Text = claIO.Ultima_Fornitura_NelMeseAnnoDi(RecAna.CodiceFiscale, Categoria_Corrente.PadRight(30), USR, "7")
+        If Categoria_Corrente <> "" Then LabelUltimaFornitura.Text = claIO.Ultima_Fornitura_NelMeseAnnoDi(RecAna.CodiceFiscale, Categoria_Corrente, USR, "7")
     End Sub
 
     ' The month of each form, as SupplyPrinter counts them from the start date.

@@ -213,6 +213,7 @@ Namespace OleDb
             SqliteFunction.RegisterFunction(GetType(JetCDate))
             SqliteFunction.RegisterFunction(GetType(JetVal))
             SqliteFunction.RegisterFunction(GetType(JetLeft))
+            SqliteFunction.RegisterFunction(GetType(JetNoCase))
             Registrate = True
         End Sub
 
@@ -262,6 +263,15 @@ Namespace OleDb
         Public Overrides Function Invoke(ByVal args() As Object) As Object
             If args(0) Is Nothing OrElse IsDBNull(args(0)) Then Return DBNull.Value
             Return Left(args(0).ToString, CInt(args(1)))
+        End Function
+    End Class
+
+    ' Text columns (COLLATE NOCASE) compare as Jet compares them: regardless of case and of trailing spaces.
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Public Class JetNoCase
+        Inherits SqliteFunction
+        Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
+            Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), True)
         End Function
     End Class
 
