@@ -82,6 +82,50 @@ Public Module Ambiente
         Application.DoEvents()
     End Sub
 
+    Public Errore As Exception
+
+    ' Runs xAzione on the form named xNome once it is open (a modal dialog), on the test's thread, then closes it.
+    Public Sub AlApririsi(ByVal xNome As String, ByVal xAzione As Action(Of Form))
+        Errore = Nothing
+        Dim xT As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler xT.Tick, Sub()
+                                Dim xF As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = xNome)
+                                If xF Is Nothing Then Return
+                                xT.Stop()
+                                Try
+                                    xAzione(xF)
+                                Catch ex As Exception
+                                    Errore = ex
+                                End Try
+                                xF.Close()
+                            End Sub
+        xT.Start()
+    End Sub
+
+    Private Function CartellaPdf() As String
+        Return IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+    End Function
+
+    ' The PDFs that the CUPS-PDF printer has written into $HOME/PDF so far.
+    Public Function PdfPresenti() As String()
+        If Not IO.Directory.Exists(CartellaPdf) Then Return New String() {}
+        Return IO.Directory.GetFiles(CartellaPdf, "*.pdf")
+    End Function
+
+    ' The text of the PDF that the printer writes next, after xPresenti.
+    Public Function PdfDopo(ByVal xPresenti As String()) As String
+        For i As Integer = 1 To 100
+            Dim xNuovi As String() = PdfPresenti().Except(xPresenti).ToArray
+            If xNuovi.Length > 0 Then
+                Threading.Thread.Sleep(500)
+                Dim xP As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & xNuovi(0) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Return xP.StandardOutput.ReadToEnd
+            End If
+            Threading.Thread.Sleep(200)
+        Next
+        Return ""
+    End Function
+
     ' A message box shown on the test's thread gets Risposta; its caption is kept in Titoli.
     Private Sub AvviaRisponditore()
         If Orologio Is Nothing Then Orologio = New System.Windows.Forms.Timer With {.Interval = 30}

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' SCHEDA: the card, the stored schede, the printed forms and the movements, through fIns's handlers.
 <TestFixture>
 Public Class SchedaTests
@@ -83,8 +81,7 @@ Public Class SchedaTests
         Riga("B2", "24")
         Clic(F, "BSalvaNomeScheda")
         CType(T("ChStampaAnteprima"), CheckBox).Checked = False
-        Dim xCartella As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim xPrima As Date = Date.Now
+        Dim xPrima As String() = PdfPresenti()
         Clic(F, "ButtStampa")
         Assert.AreEqual("4", Scalare(DB, "SELECT COUNT(*) FROM Movimenti"))
         Assert.AreEqual("20|4", Scalare(DB, "SELECT GROUP_CONCAT(Qta, '|') FROM (SELECT Qta FROM Movimenti WHERE Codice = 'B2' ORDER BY CDATE(DataMeseAnno))"))
@@ -92,17 +89,7 @@ Public Class SchedaTests
         Assert.IsTrue(T("Label_Mov_Esiste_2").Visible, "INSERITO!")
 
         ' The PDF of the default printer (CUPS-PDF) holds the patient, the months and the rows.
-        Dim xTesto As String = ""
-        For i As Integer = 1 To 100
-            Dim xPdf = If(Directory.Exists(xCartella), New DirectoryInfo(xCartella).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= xPrima.AddSeconds(-1)).ToList, New List(Of FileInfo))
-            If xPdf.Count > 0 Then
-                Threading.Thread.Sleep(500)
-                Dim xP As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & xPdf(0).FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                xTesto = xP.StandardOutput.ReadToEnd
-                Exit For
-            End If
-            Threading.Thread.Sleep(200)
-        Next
+        Dim xTesto As String = PdfDopo(xPrima)
         StringAssert.Contains("ROSSI MARIO", xTesto)
         StringAssert.Contains("MARZO 2026", xTesto)
         StringAssert.Contains("APRILE 2026", xTesto)

@@ -115,7 +115,7 @@ Public Class Lettera
             Carta = "ANTEPRIMA"
         End If
 
-        claStampa.Stampa_Lettera(Carta, USR.Unita, Tipo_Patologia & ".txt", "Logo_Intesta.JPG", ChListaBox_Elenco)
+        claStampa.Stampa_Lettera(Carta, USR.Unita, "FileDiTesto\" & Tipo_Patologia & ".txt", "Logo_Intesta.JPG", ChListaBox_Elenco)
 
     End Sub
 
@@ -156,7 +156,7 @@ End Class
 
 
 
-Module Modulo
+Public Module Modulo
 
 
     Public Tipo_Patologia As String = ""

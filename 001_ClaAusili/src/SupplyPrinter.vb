@@ -186,7 +186,7 @@ Public Class SupplyPrinter
         ' Here Conta becomes the page cursor, starting at the first filled slot.
         Conta = 1
 
-        If Not File.Exists(Unita & Modulo.Tipo_Patologia & ".txt") Then Exit Sub
+        If Not File.Exists(Unita & Nome_File_Lettera) Then Exit Sub
 
         RichText_Lettera.LoadFile(Unita & Nome_File_Lettera)
 

@@ -103,4 +103,14 @@ Partial Public Class fIns
         claIO.Cancella_Movimenti(USR.cMOV2, USR, "7", Data_Da(), Data_A())
     End Sub
 
+    ' The letters of the chosen category for the patients with movements in the range.
+    Private Sub Butt_Lettere_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Butt_Lettere.Click
+        ClaAusili.Modulo.Tipo_Patologia = Categoria_Consulta()
+        ClaAusili.Modulo.USR = USR
+        ClaAusili.Modulo.Data_Da = Data_Da()
+        ClaAusili.Modulo.Data_a = Data_A()
+        Dim xLettera As New ClaAusili.Lettera
+        xLettera.ShowDialog()
+    End Sub
+
 End Class
