@@ -97,7 +97,7 @@ Public Module Ambiente
                                 Catch ex As Exception
                                     Errore = ex
                                 End Try
-                                xF.Close()
+                                If Not xF.IsDisposed Then xF.Close()
                             End Sub
         xT.Start()
     End Sub

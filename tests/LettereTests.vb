@@ -30,7 +30,7 @@ Public Class LettereTests
                                   Clic(L, "Butt_Stampa")
                               End Sub)
         Clic(F, "Butt_Lettere")
-        If Errore IsNot Nothing Then Throw Errore
+        If Errore IsNot Nothing Then Throw New Exception("nel dialogo", Errore)
         Dim xElenco As String = IO.File.ReadAllText("FileDiTesto\Elenco DIABETICO.txt")
         StringAssert.Contains("ROSSI MARIO", xElenco)
         StringAssert.DoesNotContain("VERDI", xElenco)

@@ -474,6 +474,8 @@ Partial Class Mov
         '
         'Dgv_Tab
         '
+        ' No new-row line: Mono's grid, bound before it is filled, fails on it and misses the filled rows.
+        Me.Dgv_Tab.AllowUserToAddRows = False
         Me.Dgv_Tab.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.Dgv_Tab.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.Dgv_Tab.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -193,6 +193,8 @@ Public Class Mov
         End Try
         '-------------------------------------------------------------------------------------------------
         xUSR.Read_DTT_01(xDST, xUSR.Cn, xSQL, 0, xNome_Tab)
+        ' Bound again after the read: Mono's grid does not take up the columns that the read adds.
+        Dgv_Tab.DataSource = Nothing : Dgv_Tab.DataSource = xDST.Dt
         '-------------------------------------------------------------------------------------------------
 
     End Sub

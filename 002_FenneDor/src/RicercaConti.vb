@@ -39,7 +39,7 @@ Public Class RicercaConti
                     ChAlfabetica.Checked = False
                 End If
             Case Keys.Escape
-                Dispose()
+                Close()
         End Select
     End Sub
 
@@ -111,7 +111,7 @@ Public Class RicercaConti
             If NomeTabella = "Anagrafiche" Then
                 ClaRisultato.Valore3 = DgV.Item(2, DgV.CurrentCell.RowIndex).Value.ToString
             End If
-            Dispose()
+            Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -123,7 +123,7 @@ Public Class RicercaConti
                 RestituisciRisultato_Chiudo()
             Case Keys.Escape
                 e.SuppressKeyPress = True   'Elimino definitivamente
-                Dispose()
+                Close()
         End Select
     End Sub
 

@@ -142,19 +142,23 @@ Namespace OleDb
         End Function
 
         Public Function Fill(ByVal xTable As DataTable) As Integer
-            Return JetSql.Esegui(Function() Crea().Fill(xTable))
+            Return Aperto(Function() Crea().Fill(xTable))
         End Function
 
         Public Function Fill(ByVal xSet As DataSet, ByVal xTableName As String) As Integer
-            Return JetSql.Esegui(Function() Crea().Fill(xSet, xTableName))
+            Return Aperto(Function() Crea().Fill(xSet, xTableName))
         End Function
 
         Public Function Update(ByVal xTable As DataTable) As Integer
-            Return JetSql.Esegui(Function() Aggiornatore().Update(xTable))
+            Return Aperto(Function() Aggiornatore().Update(xTable))
         End Function
 
         Public Function Update(ByVal xSet As DataSet, ByVal xTableName As String) As Integer
-            Return JetSql.Esegui(Function() Aggiornatore().Update(xSet, xTableName))
+            Return Aperto(Function() Aggiornatore().Update(xSet, xTableName))
+        End Function
+
+        Private Function Aperto(ByVal xLavoro As Func(Of Integer)) As Integer
+            Return JetSql.Aperta(SelectCommand.Connection, xLavoro)
         End Function
 
         ' Without a command builder or commands of its own the adapter cannot save, as with Jet; the
@@ -197,7 +201,8 @@ Namespace OleDb
         End Function
 
         Private Function Comando(ByVal xGet As Func(Of SqliteCommandBuilder, SqliteCommand)) As OleDbCommand
-            Return JetSql.Esegui(Function() New OleDbCommand(xGet(New SqliteCommandBuilder(Adapter.Crea())).CommandText, Adapter.SelectCommand.Connection))
+            Dim xCn As OleDbConnection = Adapter.SelectCommand.Connection
+            Return JetSql.Aperta(xCn, Function() New OleDbCommand(xGet(New SqliteCommandBuilder(Adapter.Crea())).CommandText, xCn))
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -224,6 +229,17 @@ Namespace OleDb
                 xParti(i) = Regex.Replace(xParti(i).Replace("&", "||"), "\bLEFT\s*\(", "JETLEFT(", RegexOptions.IgnoreCase)
             Next
             Return String.Join("", xParti)
+        End Function
+
+        ' As ADO.NET's adapter and command builder do, a closed connection is opened for the work and closed after it.
+        Friend Function Aperta(Of T)(ByVal xCn As OleDbConnection, ByVal xLavoro As Func(Of T)) As T
+            Dim xChiusa As Boolean = xCn IsNot Nothing AndAlso xCn.State = ConnectionState.Closed
+            If xChiusa Then xCn.Open()
+            Try
+                Return Esegui(xLavoro)
+            Finally
+                If xChiusa Then xCn.Close()
+            End Try
         End Function
 
         Friend Function Esegui(Of T)(ByVal xLavoro As Func(Of T)) As T
