@@ -12,7 +12,7 @@ Public Module Ambiente
         Dim xCartella As String = Path.Combine(Path.GetTempPath(), "ausili-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(xCartella)
         For Each xFile As String In Directory.GetFiles(xDati)
-            If Not xFile.EndsWith(".dll") Then File.Copy(xFile, Path.Combine(xCartella, Path.GetFileName(xFile)))
+            If Not xFile.EndsWith(".dll") And Not xFile.EndsWith(".db") Then File.Copy(xFile, Path.Combine(xCartella, Path.GetFileName(xFile)))
         Next
         Sqlite(xCartella, "ASL.dll", "ASL.sql")
         Sqlite(xCartella, "CL.dll", "CL.sql")
