@@ -142,3 +142,28 @@ Public Module Ambiente
     End Sub
 End Module
 
+' A test fixture on the running program: fIns open in a fresh data folder, DB a connection of the test's own.
+Public MustInherit Class ConProgramma
+    Protected F As DAusili.fIns
+    Protected DB As IXVOVEX.ClaUtili.cUser
+
+    Protected Sub Apri_Programma()
+        F = ApriProgramma()
+        DB = NuovoUtente()
+    End Sub
+
+    ' LOGIN, then the button of the panel.
+    Protected Sub Entra(ByVal xBottone As String)
+        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
+        Clic(F, xBottone)
+    End Sub
+
+    Protected Function T(ByVal xNome As String) As Control
+        Return Trova(Of Control)(F, xNome)
+    End Function
+
+    <TearDown>
+    Public Sub Chiudi()
+        F.Dispose()
+    End Sub
+End Class

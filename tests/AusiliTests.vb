@@ -1,26 +1,13 @@
 ' AUSILI: the aids catalogue and the distribution plans, through fIns's handlers.
 <TestFixture>
 Public Class AusiliTests
-
-    Private F As DAusili.fIns
-    Private DB As IXVOVEX.ClaUtili.cUser
+    Inherits ConProgramma
 
     <SetUp>
     Public Sub Apri()
-        F = ApriProgramma()
-        DB = NuovoUtente()
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "ButtAusili")
+        Apri_Programma()
+        Entra("ButtAusili")
     End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        F.Dispose()
-    End Sub
-
-    Private Function T(ByVal xNome As String) As Control
-        Return Trova(Of Control)(F, xNome)
-    End Function
 
     Private Sub Leggi(ByVal xCodice As String)
         T("tCodiceFAR").Text = xCodice

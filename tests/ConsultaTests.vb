@@ -1,13 +1,7 @@
 ' CONSULTA: movements, totals per aid, patients per category, deadlines, through fIns's handlers.
 <TestFixture>
 Public Class ConsultaTests
-
-    Private F As DAusili.fIns
-    Private DB As IXVOVEX.ClaUtili.cUser
-
-    Private Function T(ByVal xNome As String) As Control
-        Return Trova(Of Control)(F, xNome)
-    End Function
+    Inherits ConProgramma
 
     Private Sub Mov(ByVal xId As String, ByVal xCF As String, ByVal xCat As String, ByVal xMese As String, ByVal xCodice As String, ByVal xQta As String, ByVal xValore As String)
         Sql(DB, "INSERT INTO Movimenti (CodiceMov_Rigo, TipoCategoria, Data, CodiceFiscale, TipoFornitura, Periodo, DataMeseAnno, MeseAnno, Codice, Qta, TotaleRigo) VALUES ('" & xId & "', '" & xCat.PadRight(30) & "', '10/01/2026', '" & xCF & "', 'MENSILE', '2', '01/" & xMese & "', 'X', '" & xCodice & "', '" & xQta & "', '" & xValore & "')")
@@ -16,8 +10,7 @@ Public Class ConsultaTests
     ' Two patients in DIABETICO, one of them also in INCONTINENTE; months 01 to 03/2026.
     <SetUp>
     Public Sub Apri()
-        F = ApriProgramma()
-        DB = NuovoUtente()
+        Apri_Programma()
         Sql(DB, "INSERT INTO Ausili (Codice, Descrizione) VALUES ('A1', 'STRISCE'), ('C3', 'PANNOLONI')")
         Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, Scomparso, Nota2, nFater, DataValiditaSospensione, nSesat) VALUES ('RSS MRA 80A01 H501 U', 'ROSSI MARIO', 'False', '15/02/2026 RINNOVO', '1', '20/02/2026', ''), ('VRD GPP 70B02 B429 J', 'VERDI GIUSEPPE', 'True', '15/02/2027 RINNOVO', '', '', '')")
         Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, AttivoAN) VALUES ('RSS MRA 80A01 H501 UDIABETICO', 'N'), ('VRD GPP 70B02 B429 JDIABETICO', 'N'), ('RSS MRA 80A01 H501 UINCONTINENTE', 'S')")
@@ -26,15 +19,9 @@ Public Class ConsultaTests
         Mov("M3", "VRD GPP 70B02 B429 J", "DIABETICO", "02/2026", "A1", "50", "25,00")
         Mov("M4", "RSS MRA 80A01 H501 U", "INCONTINENTE", "02/2026", "C3", "90", "30,00")
         Mov("M5", "RSS MRA 80A01 H501 U", "DIABETICO", "03/2026", "A1", "100", "50,00")
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "ButtTotali")
+        Entra("ButtTotali")
         CType(T("dDataDa"), DateTimePicker).Value = New Date(2026, 2, 1)
         CType(T("dDataA"), DateTimePicker).Value = New Date(2026, 2, 28)
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        F.Dispose()
     End Sub
 
     Private Function Righe(ByVal xGrid As String, ByVal xColonna As String) As String()

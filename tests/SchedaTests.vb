@@ -1,34 +1,21 @@
 ' SCHEDA: the card, the stored schede, the printed forms and the movements, through fIns's handlers.
 <TestFixture>
 Public Class SchedaTests
-
-    Private F As DAusili.fIns
-    Private DB As IXVOVEX.ClaUtili.cUser
-
-    Private Function T(ByVal xNome As String) As Control
-        Return Trova(Of Control)(F, xNome)
-    End Function
+    Inherits ConProgramma
 
     ' A patient with a DIABETICO category, MENSILE over 2 periods from MARZO 2026, and two aids, one with a plan.
     <SetUp>
     Public Sub Apri()
-        F = ApriProgramma()
-        DB = NuovoUtente()
+        Apri_Programma()
         Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, Scomparso, NatoIL) VALUES ('RSS MRA 80A01 H501 U', 'ROSSI MARIO', 'False', '01/01/1980')")
         Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, TipoFornitura, MesePartenza, Periodi, AttivoAN, NonCodiceN, Quota, NomeScheda) VALUES ('RSS MRA 80A01 H501 UDIABETICO', 'MENSILE', 'MARZO      2026', '2', 'N', 'N', '0', '')")
         Sql(DB, "INSERT INTO Ausili (Codice, Descrizione, UM, PzConfezione, Valore) VALUES ('A1', 'STRISCE GLICEMIA', 'PZ', '50', '0,50'), ('B2', 'LANCETTE PUNGIDITO', 'PZ', '100', '0,10')")
         Sql(DB, "INSERT INTO DistrMese (CodFarmaco_TQta, Codice, TQta, Mese1, Mese2) VALUES ('B224', 'B2', '24', '20', '4')")
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "ButtUtente")
+        Entra("ButtUtente")
         T("tCodiceFiscale").Text = "RSSMRA80A01H501U"
         Tasto(T("tCodiceFiscale"), Keys.Enter)
         CType(T("Lista_CAT"), ListBox).SelectedIndex = 0
         Clic(F, "ButtScheda")
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        F.Dispose()
     End Sub
 
     Private Sub Riga(ByVal xCodice As String, ByVal xQta As String)

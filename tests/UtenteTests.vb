@@ -1,26 +1,13 @@
 ' UTENTE: the patient registry and the patient's categories, through fIns's handlers.
 <TestFixture>
 Public Class UtenteTests
-
-    Private F As DAusili.fIns
-    Private DB As IXVOVEX.ClaUtili.cUser
+    Inherits ConProgramma
 
     <SetUp>
     Public Sub Apri()
-        F = ApriProgramma()
-        DB = NuovoUtente()
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "ButtUtente")
+        Apri_Programma()
+        Entra("ButtUtente")
     End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        F.Dispose()
-    End Sub
-
-    Private Function T(ByVal xNome As String) As Control
-        Return Trova(Of Control)(F, xNome)
-    End Function
 
     Private Sub Codice(ByVal xCF As String)
         T("tCodiceFiscale").Text = xCF

@@ -1,9 +1,7 @@
 ' VARI: Statistica, Mov, Ana_Comune_Dati and RicercaConti opened from fIns, and the copy of the data.
 <TestFixture>
 Public Class VariTests
-
-    Private F As DAusili.fIns
-    Private DB As IXVOVEX.ClaUtili.cUser
+    Inherits ConProgramma
 
     Private Function C(Of T As Control)(ByVal xForm As Form, ByVal xNome As String) As T
         Return Trova(Of T)(xForm, xNome)
@@ -11,20 +9,13 @@ Public Class VariTests
 
     <SetUp>
     Public Sub Apri()
-        F = ApriProgramma()
-        DB = NuovoUtente()
+        Apri_Programma()
         Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, Scomparso, NatoIL, DataScomparso, ResidenteIN, nAutorizzazione) VALUES ('RSS MRA 80A01 H501 U', 'ROSSI MARIO', 'False', '01/01/1980', '', 'GELA', '2'), ('VRD GPP 70B02 B429 J', 'VERDI GIUSEPPE', 'True', '02/02/1970', '10/02/2026', 'GELA', '1')")
         Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, MesePartenza) VALUES ('RSS MRA 80A01 H501 UDIABETICO', 'MARZO      2026'), ('VRD GPP 70B02 B429 JDIABETICO', 'MARZO      2026')")
         Sql(DB, "INSERT INTO Ausili (Codice, Descrizione) VALUES ('A1', 'STRISCE GLICEMIA'), ('B2', 'LANCETTE')")
         Sql(DB, "INSERT INTO Movimenti (CodiceMov_Rigo, TipoCategoria, Data, CodiceFiscale, DataMeseAnno, MeseAnno, Codice, Qta) VALUES ('M1', 'DIABETICO', '05/03/2026', 'RSS MRA 80A01 H501 U', '01/03/2026', 'MARZO      2026', 'A1', '100'), ('M2', 'DIABETICO', '05/03/2026', 'RSS MRA 80A01 H501 U', '01/04/2026', 'APRILE     2026', 'A1', '100'), ('M3', 'DIABETICO', '06/05/2026', 'VRD GPP 70B02 B429 J', '01/05/2026', 'MAGGIO     2026', 'A1', '50')")
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "Butt_Menu")
+        Entra("Butt_Menu")
         Risposta = DialogResult.Yes
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        F.Dispose()
     End Sub
 
     Private Function Dati(ByVal xGrid As DataGridView) As List(Of DataGridViewRow)
