@@ -111,6 +111,7 @@ Public Class RicercaConti
             If NomeTabella = "Anagrafiche" Then
                 ClaRisultato.Valore3 = DgV.Item(2, DgV.CurrentCell.RowIndex).Value.ToString
             End If
+            ' Close, not Dispose: under Mono disposing a modal form does not end ShowDialog.
             Close()
         Catch ex As Exception
         End Try
