@@ -1,32 +1,27 @@
 ' Letters per category: ClaAusili.Lettera opened by Butt_Lettere, its list, saved letter, list file and printing.
 <TestFixture>
 Public Class LettereTests
-
-    Private Function C(Of T As Control)(ByVal xForm As Form, ByVal xNome As String) As T
-        Return Trova(Of T)(xForm, xNome)
-    End Function
+    Inherits ConProgramma
 
     <Test>
     Public Sub Letter_ListsThePatients_SavesLetterAndList_AndPrintsOnePagePerTickedPatient()
-        Dim F As DAusili.fIns = ApriProgramma()
-        Dim DB As IXVOVEX.ClaUtili.cUser = NuovoUtente()
+        Apri_Programma()
         Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, IndirizzoN, ResidenteIN) VALUES ('RSS MRA 80A01 H501 U', 'ROSSI MARIO', 'VIA ROMA 1', 'CALTANISSETTA'), ('VRD GPP 70B02 B429 J', 'VERDI GIUSEPPE', 'VIA VERDI 2', 'GELA')")
         Sql(DB, "INSERT INTO Movimenti (CodiceMov_Rigo, TipoCategoria, CodiceFiscale, DataMeseAnno) VALUES ('M1', 'DIABETICO                     ', 'RSS MRA 80A01 H501 U', '01/02/2026'), ('M2', 'DIABETICO                     ', 'VRD GPP 70B02 B429 J', '01/02/2026'), ('M3', 'TALASSEMICO', 'RSS MRA 80A01 H501 U', '01/02/2026'), ('M4', 'DIABETICO', 'RSS MRA 80A01 H501 U', '01/06/2026')")
-        Tasto(Trova(Of TextBox)(F, "Tc"), Keys.Enter)
-        Clic(F, "ButtTotali")
+        Entra("ButtTotali")
         Trova(Of RadioButton)(F, "R_Diabetici").Checked = True
         Trova(Of DateTimePicker)(F, "dDataDa").Value = New Date(2026, 1, 1)
         Trova(Of DateTimePicker)(F, "dDataA").Value = New Date(2026, 3, 31)
         Dim xPrima As String() = PdfPresenti()
         Risposta = DialogResult.Yes
         AlApririsi("Lettera", Sub(L)
-                                  Dim xLista As CheckedListBox = C(Of CheckedListBox)(L, "ChListaBox_Elenco")
+                                  Dim xLista As CheckedListBox = Trova(Of CheckedListBox)(L, "ChListaBox_Elenco")
                                   Assert.AreEqual(2, xLista.CheckedItems.Count)
-                                  C(Of RichTextBox)(L, "RichTextBox1").Text = "Si comunica il rinnovo della fornitura."
+                                  Trova(Of RichTextBox)(L, "RichTextBox1").Text = "Si comunica il rinnovo della fornitura."
                                   Clic(L, "Butt_Salva_Lettera")
                                   xLista.SetItemChecked(xLista.Items.IndexOf(xLista.Items.Cast(Of String).First(Function(s) s.StartsWith("VERDI"))), False)
                                   Clic(L, "ButtSalvaElencoTesto")
-                                  C(Of CheckBox)(L, "Ch_Preview").Checked = False
+                                  Trova(Of CheckBox)(L, "Ch_Preview").Checked = False
                                   Clic(L, "Butt_Stampa")
                               End Sub)
         Clic(F, "Butt_Lettere")
@@ -42,10 +37,9 @@ Public Class LettereTests
 
         ' The saved letter comes back on reopening.
         Dim xTesto As String = ""
-        AlApririsi("Lettera", Sub(L) xTesto = C(Of RichTextBox)(L, "RichTextBox1").Text)
+        AlApririsi("Lettera", Sub(L) xTesto = Trova(Of RichTextBox)(L, "RichTextBox1").Text)
         Clic(F, "Butt_Lettere")
         StringAssert.Contains("Si comunica il rinnovo della fornitura.", xTesto)
-        F.Dispose()
     End Sub
 
 End Class

@@ -3,10 +3,6 @@
 Public Class VariTests
     Inherits ConProgramma
 
-    Private Function C(Of T As Control)(ByVal xForm As Form, ByVal xNome As String) As T
-        Return Trova(Of T)(xForm, xNome)
-    End Function
-
     <SetUp>
     Public Sub Apri()
         Apri_Programma()
@@ -31,22 +27,22 @@ Public Class VariTests
     <Test>
     Public Sub Statistica_TotalsStartsPerMonthOfficesAndDeceasedList()
         Apri_Form("Butt_Statistica", "Statistica", Sub(S)
-            Assert.AreEqual("3", C(Of Label)(S, "Label_Tot_MovV").Text)
-            Assert.AreEqual("1", C(Of Label)(S, "LabelTotaleUtenti").Text)
-            Assert.AreEqual("1", C(Of Label)(S, "Label_Utenti_Deceduti").Text)
-            Assert.AreEqual("2", C(Of Label)(S, "Label_Tot_Categorie").Text)
-            Assert.AreEqual(6, C(Of ComboBox)(S, "ComboAnno").Items.Count)
-            C(Of ComboBox)(S, "ComboAnno").Text = "2026"
+            Assert.AreEqual("3", Trova(Of Label)(S, "Label_Tot_MovV").Text)
+            Assert.AreEqual("1", Trova(Of Label)(S, "LabelTotaleUtenti").Text)
+            Assert.AreEqual("1", Trova(Of Label)(S, "Label_Utenti_Deceduti").Text)
+            Assert.AreEqual("2", Trova(Of Label)(S, "Label_Tot_Categorie").Text)
+            Assert.AreEqual(6, Trova(Of ComboBox)(S, "ComboAnno").Items.Count)
+            Trova(Of ComboBox)(S, "ComboAnno").Text = "2026"
             Clic(S, "Butt_Calcola")
-            Assert.AreEqual("2", C(Of Label)(S, "LabelDiabetici_03").Text)
-            Assert.AreEqual("0", C(Of Label)(S, "LabelDiabetici_04").Text)
-            Assert.AreEqual("1", C(Of Label)(S, "Label_Diabetici_Scomparsi").Text)
-            C(Of DateTimePicker)(S, "dDataDa").Value = New Date(2026, 3, 1)
-            C(Of DateTimePicker)(S, "dDataA").Value = New Date(2026, 3, 31)
+            Assert.AreEqual("2", Trova(Of Label)(S, "LabelDiabetici_03").Text)
+            Assert.AreEqual("0", Trova(Of Label)(S, "LabelDiabetici_04").Text)
+            Assert.AreEqual("1", Trova(Of Label)(S, "Label_Diabetici_Scomparsi").Text)
+            Trova(Of DateTimePicker)(S, "dDataDa").Value = New Date(2026, 3, 1)
+            Trova(Of DateTimePicker)(S, "dDataA").Value = New Date(2026, 3, 31)
             Clic(S, "Button1")
-            Assert.AreEqual(100, C(Of ProgressBar)(S, "ProgBar1").Value)
-            Assert.AreEqual("1", C(Of Label)(S, "Label_Diabetici_uff").Text)
-            Assert.AreEqual("1", C(Of Label)(S, "Label_Ut_Rinnovo").Text)
+            Assert.AreEqual(100, Trova(Of ProgressBar)(S, "ProgBar1").Value)
+            Assert.AreEqual("1", Trova(Of Label)(S, "Label_Diabetici_uff").Text)
+            Assert.AreEqual("1", Trova(Of Label)(S, "Label_Ut_Rinnovo").Text)
             Clic(S, "Button_Elenco_Scomparsi")
         End Sub)
         StringAssert.Contains("VERDI GIUSEPPE", IO.File.ReadAllText("FileDiTesto\Elenco Scomparsi.txt"))
@@ -55,37 +51,37 @@ Public Class VariTests
     <Test>
     Public Sub Mov_ConsultsByDayAndReferenceDateAndCode_SavesEdits_DeletesTheRange_AndShowsAnyTable()
         Apri_Form("Butt_Mov", "Mov", Sub(M)
-            C(Of DateTimePicker)(M, "dDataDa").Value = New Date(2026, 3, 1)
-            C(Of DateTimePicker)(M, "dDataA").Value = New Date(2026, 4, 30)
+            Trova(Of DateTimePicker)(M, "dDataDa").Value = New Date(2026, 3, 1)
+            Trova(Of DateTimePicker)(M, "dDataA").Value = New Date(2026, 4, 30)
             Clic(M, "Butt_Leggo")
-            Assert.AreEqual("2", C(Of Label)(M, "Ln_mov").Text, C(Of DateTimePicker)(M, "dDataDa").Text & "|" & String.Join(",", Titoli))
-            C(Of CheckBox)(M, "Ch_Data_Riferimento").Checked = True
+            Assert.AreEqual("2", Trova(Of Label)(M, "Ln_mov").Text, Trova(Of DateTimePicker)(M, "dDataDa").Text & "|" & String.Join(",", Titoli))
+            Trova(Of CheckBox)(M, "Ch_Data_Riferimento").Checked = True
             Clic(M, "Butt_Leggo")
-            Assert.AreEqual("2", C(Of Label)(M, "Ln_mov").Text)
-            C(Of CheckBox)(M, "Ch_Data_01").Checked = True
-            C(Of TextBox)(M, "txt_GG").Text = "01/05"
+            Assert.AreEqual("2", Trova(Of Label)(M, "Ln_mov").Text)
+            Trova(Of CheckBox)(M, "Ch_Data_01").Checked = True
+            Trova(Of TextBox)(M, "txt_GG").Text = "01/05"
             Clic(M, "Butt_Leggo")
-            Assert.AreEqual("1", C(Of Label)(M, "Ln_mov").Text)
-            Dim xGrid As DataGridView = C(Of DataGridView)(M, "Dgv_Mov")
+            Assert.AreEqual("1", Trova(Of Label)(M, "Ln_mov").Text)
+            Dim xGrid As DataGridView = Trova(Of DataGridView)(M, "Dgv_Mov")
             CType(xGrid.DataSource, DataTable).Rows(0)("Qta") = "60"
             Clic(M, "Butt_Aggiorno")
             Assert.AreEqual("60", Scalare(DB, "SELECT Qta FROM Movimenti WHERE CodiceMov_Rigo = 'M3'"))
 
-            Dim xCF As ComboBox = C(Of ComboBox)(M, "Combo_CodiceFiscale")
+            Dim xCF As ComboBox = Trova(Of ComboBox)(M, "Combo_CodiceFiscale")
             GetType(Control).GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xCF, {EventArgs.Empty})
             Assert.AreEqual(2, xCF.Items.Count, String.Join(",", Titoli))
             xCF.SelectedIndex = 0
             GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xCF, {EventArgs.Empty})
-            Assert.AreEqual("2", C(Of Label)(M, "Ln_mov").Text)
+            Assert.AreEqual("2", Trova(Of Label)(M, "Ln_mov").Text)
 
-            C(Of CheckBox)(M, "Ch_Data_01").Checked = False
+            Trova(Of CheckBox)(M, "Ch_Data_01").Checked = False
             Clic(M, "Butt_Leggo")
             Clic(M, "Butt_Cancella")
             Assert.AreEqual("M3", Scalare(DB, "SELECT GROUP_CONCAT(CodiceMov_Rigo) FROM Movimenti"))
 
-            C(Of ComboBox)(M, "Combo_DataBase").SelectedItem = "AUSILI"
+            Trova(Of ComboBox)(M, "Combo_DataBase").SelectedItem = "AUSILI"
             Clic(M, "B_Database")
-            Dim xTab As DataGridView = C(Of DataGridView)(M, "Dgv_Tab")
+            Dim xTab As DataGridView = Trova(Of DataGridView)(M, "Dgv_Tab")
             Assert.AreEqual(2, xTab.Rows.Count)
             CType(xTab.DataSource, DataTable).Rows(1)("Descrizione") = "LANCETTE PUNGIDITO"
             Clic(M, "B_Update_Tab")
@@ -99,20 +95,20 @@ Public Class VariTests
         Dim xCmd As New OleDb.OleDbCommand("INSERT INTO AnagraficheCL (CodiceFiscale, Nominativo) VALUES ('RSSMRA80A01H501U', 'ROSSI MARIO'), ('BNCLRA85C41G273R', 'BIANCHI LAURA'), ('RSSMRA80A01H501U', 'ROSSI MARIO BIS')", DB.CnCL)
         xCmd.ExecuteNonQuery()
         Apri_Form("Butt_Comune", "Ana_Comune_Dati", Sub(A)
-            C(Of TextBox)(A, "Txt_Ricerca").Text = "ROSSI"
-            Tasto(C(Of TextBox)(A, "Txt_Ricerca"), Keys.Down)
-            Assert.AreEqual(2, Dati(C(Of DataGridView)(A, "Dgv_Comune")).Count)
-            Assert.AreEqual(1, Dati(C(Of DataGridView)(A, "Dgv_Dati")).Count)
-            C(Of TextBox)(A, "Txt_Ricerca").Text = "TUTTI"
-            C(Of CheckBox)(A, "Ch_Ord_N_Autoriz").Checked = True
-            Tasto(C(Of TextBox)(A, "Txt_Ricerca"), Keys.Down)
-            Dim xDati As DataGridView = C(Of DataGridView)(A, "Dgv_Dati")
+            Trova(Of TextBox)(A, "Txt_Ricerca").Text = "ROSSI"
+            Tasto(Trova(Of TextBox)(A, "Txt_Ricerca"), Keys.Down)
+            Assert.AreEqual(2, Dati(Trova(Of DataGridView)(A, "Dgv_Comune")).Count)
+            Assert.AreEqual(1, Dati(Trova(Of DataGridView)(A, "Dgv_Dati")).Count)
+            Trova(Of TextBox)(A, "Txt_Ricerca").Text = "TUTTI"
+            Trova(Of CheckBox)(A, "Ch_Ord_N_Autoriz").Checked = True
+            Tasto(Trova(Of TextBox)(A, "Txt_Ricerca"), Keys.Down)
+            Dim xDati As DataGridView = Trova(Of DataGridView)(A, "Dgv_Dati")
             Assert.AreEqual({"VERDI GIUSEPPE", "ROSSI MARIO"}, Dati(xDati).Select(Function(r) r.Cells("Nominativo").Value.ToString).ToArray)
             CType(xDati.DataSource, DataSet).Tables("Anagrafiche").Rows(1)("Nominativo") = "ROSSI MARIO ANTONIO"
             Clic(A, "Button1")
             Assert.AreEqual("ROSSI MARIO ANTONIO", Scalare(DB, "SELECT Nominativo FROM Anagrafiche WHERE nAutorizzazione = '2'"))
             Clic(A, "Butt_CF_Doppi")
-            Dim xDoppi As ListBox = C(Of ListBox)(A, "Lista_CF")
+            Dim xDoppi As ListBox = Trova(Of ListBox)(A, "Lista_CF")
             Assert.AreEqual(1, xDoppi.Items.Count)
             StringAssert.StartsWith("RSSMRA80A01H501U", xDoppi.Items(0).ToString)
         End Sub)
@@ -122,9 +118,9 @@ Public Class VariTests
     Public Sub F3Search_ListsMatches_AndHandsTheChosenRowBack()
         Clic(F, "ButtScheda")
         AlApririsi("RicercaConti", Sub(R)
-                                       C(Of TextBox)(R, "txtRicerca").Text = "LANC"
-                                       Tasto(C(Of TextBox)(R, "txtRicerca"), Keys.Enter)
-                                       Dim xGrid As DataGridView = C(Of DataGridView)(R, "DgV")
+                                       Trova(Of TextBox)(R, "txtRicerca").Text = "LANC"
+                                       Tasto(Trova(Of TextBox)(R, "txtRicerca"), Keys.Enter)
+                                       Dim xGrid As DataGridView = Trova(Of DataGridView)(R, "DgV")
                                        Assert.AreEqual(1, xGrid.Rows.Count)
                                        xGrid.CurrentCell = xGrid.Rows(0).Cells(0)
                                        Tasto(xGrid, Keys.Enter)

@@ -11,8 +11,12 @@ Partial Public Class fIns
         tPeriodi_2.Text = RecCat.Periodi.Trim
         tNomeScheda.Text = RecCat.NomeScheda.Trim
         If RecCat.MesePartenza.Trim <> "" Then LabelMesePartenza.Text = RecCat.MesePartenza
-        If IsDate("1 " & RecCat.MesePartenza) Then dData_Mov.Value = CDate("1 " & RecCat.MesePartenza)
-        Mostra_Mov_Esistente()
+        ' A new date shows the movements through dData_Mov.TextChanged; the same date does it here.
+        If IsDate("1 " & RecCat.MesePartenza) AndAlso CDate("1 " & RecCat.MesePartenza) <> dData_Mov.Value Then
+            dData_Mov.Value = CDate("1 " & RecCat.MesePartenza)
+        Else
+            Mostra_Mov_Esistente()
+        End If
     End Sub
 
     Private Sub TCodFarmaco_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TCodFarmaco.KeyDown
@@ -139,16 +143,23 @@ Partial Public Class fIns
         If Categoria_Corrente <> "" Then LabelUltimaFornitura.Text = claIO.Ultima_Fornitura_NelMeseAnnoDi(RecAna.CodiceFiscale, Categoria_Corrente, USR, "7")
     End Sub
 
-    ' The month of each form, as SupplyPrinter counts them from the start date.
-    Private Function Passo_Fornitura() As Integer
-        Select Case LTipoFornitura.Text
+    ' The months of one period of a supply type, 0 for one that is not known.
+    Private Function Mesi_Periodo(ByVal xTipoFornitura As String) As Integer
+        Select Case xTipoFornitura
             Case "MENSILE" : Return 1
             Case "BIMESTRALE" : Return 2
             Case "TRIMESTRALE" : Return 3
             Case "QUADRIMESTRALE" : Return 4
             Case "SEMESTRALE" : Return 6
+            Case "ANNUALE" : Return 12
         End Select
         Return 0
+    End Function
+
+    ' The month of each form, as SupplyPrinter counts them from the start date: ANNUALE repeats the start month.
+    Private Function Passo_Fornitura() As Integer
+        If LTipoFornitura.Text = "ANNUALE" Then Return 0
+        Return Mesi_Periodo(LTipoFornitura.Text)
     End Function
 
     ' Stampa ed Salva: the monthly forms, then one movement a row for each month issued.

@@ -29,6 +29,7 @@ Partial Public Class fIns
         If xCategorie Then
             Lista_CAT.Items.Clear()
             Azzera_Categoria("")
+            Mostra_Categoria_Scheda()
         End If
     End Sub
 
@@ -122,7 +123,6 @@ Partial Public Class fIns
         ChAttivoAN.Visible = xCat
         ChNoCODICE.Visible = xCat
         Mostra_Panel_INC()
-        Mostra_Categoria_Scheda()
     End Sub
 
     ' Panel_INC belongs to INCONTINENTE (FATER) and CATETERI STOMIE (SESAT).
@@ -148,32 +148,28 @@ Partial Public Class fIns
         If ComboCAT.Text = "" Or RecAna.CodiceFiscale = "" Then Exit Sub
         Lista_CAT.ClearSelected()
         Azzera_Categoria(ComboCAT.Text)
+        Mostra_Categoria_Scheda()
     End Sub
 
     Private Sub Lista_CAT_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lista_CAT.SelectedIndexChanged
         If Lista_CAT.SelectedIndex < 0 Then Exit Sub
         Azzera_Categoria(Lista_CAT.SelectedItem.ToString)
         RecCat.CodiceFiscale_Categoria = RecAna.CodiceFiscale & Categoria_Corrente
-        If Not claIO.Select_Categoria(RecCat, USR, "7") Then Exit Sub
-        ComboTipoFornitura.Text = RecCat.TipoFornitura.Trim
-        ComboInizioFornitura.Text = RecCat.MesePartenza
-        tPeriodi.Text = RecCat.Periodi.Trim
-        tQuota.Text = RecCat.Quota.Trim
-        ChAttivoAN.Checked = RecCat.AttivoAN = "S"
-        ChNoCODICE.Checked = RecCat.NonCodiceN = "S"
-        ButtCancellaCategoria.Visible = True
+        If claIO.Select_Categoria(RecCat, USR, "7") Then
+            ComboTipoFornitura.Text = RecCat.TipoFornitura.Trim
+            ComboInizioFornitura.Text = RecCat.MesePartenza
+            tPeriodi.Text = RecCat.Periodi.Trim
+            tQuota.Text = RecCat.Quota.Trim
+            ChAttivoAN.Checked = RecCat.AttivoAN = "S"
+            ChNoCODICE.Checked = RecCat.NonCodiceN = "S"
+            ButtCancellaCategoria.Visible = True
+        End If
         Mostra_Categoria_Scheda()
     End Sub
 
     Private Sub ComboTipoFornitura_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboTipoFornitura.TextChanged
-        Select Case ComboTipoFornitura.Text
-            Case "MENSILE" : tPeriodi.Text = "1"
-            Case "BIMESTRALE" : tPeriodi.Text = "2"
-            Case "TRIMESTRALE" : tPeriodi.Text = "3"
-            Case "QUADRIMESTRALE" : tPeriodi.Text = "4"
-            Case "SEMESTRALE" : tPeriodi.Text = "6"
-            Case "ANNUALE" : tPeriodi.Text = "12"
-        End Select
+        Dim xMesi As Integer = Mesi_Periodo(ComboTipoFornitura.Text)
+        If xMesi > 0 Then tPeriodi.Text = xMesi.ToString
     End Sub
 
     Private Sub tPeriodi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tPeriodi.TextChanged
@@ -220,6 +216,7 @@ Partial Public Class fIns
     Private Sub ButtCancellaCategoria_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtCancellaCategoria.Click
         If claIO.Cancello(RecAna.CodiceFiscale & Categoria_Corrente, "CATEGORIA " & Categoria_Corrente, "Cat", USR, "7", "", "") Then
             Azzera_Categoria("")
+            Mostra_Categoria_Scheda()
             Lista_Categorie()
         End If
     End Sub
