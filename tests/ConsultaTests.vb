@@ -67,7 +67,7 @@ Public Class ConsultaTests
     End Sub
 
     <Test>
-    Public Sub Deadlines_ListedAndClosed_AndADeletedRangeTakesExactlyItsMovements()
+    Public Sub Deadlines_ListedAndClosed()
         Clic(F, "Butt_Lista_Scadenze")
         Assert.IsTrue(T("PanelCons_Utenti").Visible)
         Assert.IsFalse(T("Lista_Mov").Visible)
@@ -77,7 +77,11 @@ Public Class ConsultaTests
         Clic(F, "Button2")
         Assert.IsFalse(T("PanelCons_Utenti").Visible)
         Assert.IsTrue(T("Lista_Mov").Visible)
+    End Sub
 
+    ' The first action after LOGIN: nothing opened the connection before.
+    <Test>
+    Public Sub DeletedRange_TakesExactlyItsMovements_OnlyWhenEnabled()
         Clic(F, "ButtCancellaMese")
         Assert.AreEqual("5", Scalare(DB, "SELECT COUNT(*) FROM Movimenti"))
         CType(T("Ch_Canc_Mese"), CheckBox).Checked = True

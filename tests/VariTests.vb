@@ -108,6 +108,7 @@ Public Class VariTests
             Clic(A, "Button1")
             Assert.AreEqual("ROSSI MARIO ANTONIO", Scalare(DB, "SELECT Nominativo FROM Anagrafiche WHERE nAutorizzazione = '2'"))
             Clic(A, "Butt_CF_Doppi")
+            Clic(A, "Butt_CF_Doppi")
             Dim xDoppi As ListBox = Trova(Of ListBox)(A, "Lista_CF")
             Assert.AreEqual(1, xDoppi.Items.Count)
             StringAssert.StartsWith("RSSMRA80A01H501U", xDoppi.Items(0).ToString)
@@ -118,6 +119,7 @@ Public Class VariTests
     Public Sub F3Search_ListsMatches_AndHandsTheChosenRowBack()
         Clic(F, "ButtScheda")
         AlApririsi("RicercaConti", Sub(R)
+                                       Assert.AreEqual("RICERCA AUSILI", R.Text.Trim)
                                        Trova(Of TextBox)(R, "txtRicerca").Text = "LANC"
                                        Tasto(Trova(Of TextBox)(R, "txtRicerca"), Keys.Enter)
                                        Dim xGrid As DataGridView = Trova(Of DataGridView)(R, "DgV")

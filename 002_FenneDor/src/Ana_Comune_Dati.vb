@@ -199,6 +199,7 @@ Public Class Ana_Comune_Dati
         RC = DsCL.Tables("AnagraficheCL").Rows.Count - 2
 
         Cursor = Cursors.WaitCursor
+        Lista_CF.Items.Clear()
         ' Only neighbouring rows are compared, so duplicates are found only while the grid shows
         ' the rows sorted by CodiceFiscale. The cells are read in grid display order, not dataset
         ' order.

@@ -6,7 +6,7 @@ Public Class RicercaConti
     End Sub
 
     Private Sub RicercaConti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.Text = ClaRisultato.TitoloForm
+        Me.Text = Modulo.TitoloForm
         Select Case NomeTabella
             Case "Ausili"
                 DgV.DataSource = DsMasCon

@@ -129,7 +129,7 @@ Partial Class fIns
         Me.Label76.Location = New System.Drawing.Point(305, 308)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(120, 17)
-        Me.Label76.Text = "pezzi all'anno"
+        Me.Label76.Text = "pezzi a confezione"
         Me.Label76.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'Label77
@@ -472,7 +472,7 @@ Partial Class fIns
         '
         'ButtCancellaMese
         '
-        Me.ButtCancellaMese.Location = New System.Drawing.Point(750, 507)
+        Me.ButtCancellaMese.Location = New System.Drawing.Point(750, 555)
         Me.ButtCancellaMese.Name = "ButtCancellaMese"
         Me.ButtCancellaMese.Size = New System.Drawing.Size(160, 28)
         Me.ButtCancellaMese.Text = "Cancella Mesi"
@@ -482,7 +482,7 @@ Partial Class fIns
         '
         'Ch_Canc_Mese
         '
-        Me.Ch_Canc_Mese.Location = New System.Drawing.Point(915, 510)
+        Me.Ch_Canc_Mese.Location = New System.Drawing.Point(915, 558)
         Me.Ch_Canc_Mese.Name = "Ch_Canc_Mese"
         Me.Ch_Canc_Mese.Size = New System.Drawing.Size(95, 22)
         Me.Ch_Canc_Mese.Text = "Abilita"

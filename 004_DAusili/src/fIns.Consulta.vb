@@ -100,6 +100,7 @@ Partial Public Class fIns
     ' Deletes the movements of the months in the range, only while Ch_Canc_Mese is ticked.
     Private Sub ButtCancellaMese_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtCancellaMese.Click
         If Not Ch_Canc_Mese.Checked Then Exit Sub
+        If Not USR.Apri_DB(USR.Cn, "Movimenti") Then Exit Sub
         claIO.Cancella_Movimenti(USR.cMOV2, USR, "7", Data_Da(), Data_A())
     End Sub
 
