@@ -442,7 +442,14 @@ Public Class SupplyPrinter
         End Try
 
     End Sub
+    ' Mono's printed page reports Display units (1/100 inch) but draws each unit as a point (1/72 inch),
+    ' losing the right and bottom of the page, and keeps the Graphics' transform from page to page.
+    ' The preview and .NET draw right and are left as they are.
+    Private Sub Scala_Pagina_Mono(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not CType(sender, PrintDocument).PrintController.IsPreview Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+    End Sub
     Private Sub MyDocINC_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Scala_Pagina_Mono(sender, e)
 
         Dim xdata1 As String, xdata2 As String, xdata3 As String, xdata4 As String, xdata5 As String
         Dim xX As Integer, xY As Integer
@@ -654,6 +661,7 @@ Public Class SupplyPrinter
     End Sub
 
     Private Sub MyDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Scala_Pagina_Mono(sender, e)
 
         Dim xY As Single
         Dim x As Single = 0
@@ -1191,6 +1199,7 @@ Public Class SupplyPrinter
 
     End Sub
     Private Sub MyLettera_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Scala_Pagina_Mono(sender, e)
 
         ' An empty name ends the job after a blank page, because HasMorePages stays false. This is
         ' what happens when nothing is checked.
