@@ -81,6 +81,14 @@ Public Class SchedaTests
         StringAssert.Contains("MARZO 2026", xTesto)
         StringAssert.Contains("APRILE 2026", xTesto)
         StringAssert.Contains("STRISCE GLICEMIA", xTesto)
+        StringAssert.IsMatch("N\.Scheda +1", xTesto)
+        StringAssert.IsMatch("TOTALE \S+ +52,00", xTesto)
+
+        ' INSERITO! follows the month of dData_Mov.
+        CType(T("dData_Mov"), DateTimePicker).Value = New Date(2026, 6, 1)
+        Assert.IsFalse(T("Label_Mov_Esiste_2").Visible, "June not recorded")
+        CType(T("dData_Mov"), DateTimePicker).Value = New Date(2026, 3, 1)
+        Assert.IsTrue(T("Label_Mov_Esiste_2").Visible, "March recorded")
 
         ' Printing again asks, and replaces rather than doubles.
         Risposta = DialogResult.Yes
@@ -90,6 +98,45 @@ Public Class SchedaTests
 
         Clic(F, "Button1")
         Assert.AreEqual("MAGGIO     2026", Scalare(DB, "SELECT MesePartenza FROM Categorie"))
+    End Sub
+
+    ' ANNUALE: each form carries the start month, recorded once; the next start is a year on.
+    <Test>
+    Public Sub Annual_FormsOfOneMonth_RecordedOnce_NextStartAYearOn()
+        T("ComboTipoFornitura").Text = "ANNUALE"
+        Assert.AreEqual("ANNUALE", T("LTipoFornitura").Text)
+        Assert.AreEqual("2", T("tPeriodi_2").Text)
+        Riga("A1", "100")
+        CType(T("ChStampaAnteprima"), CheckBox).Checked = False
+        Dim xPrima As String() = PdfPresenti()
+        Clic(F, "ButtStampa")
+        Assert.AreEqual("01/03/2026", Scalare(DB, "SELECT GROUP_CONCAT(DataMeseAnno, '|') FROM Movimenti"))
+        Assert.IsFalse(Titoli.Contains("Errore"), "no error box")
+        Dim xTesto As String = PdfDopo(xPrima)
+        Assert.AreEqual(2, Text.RegularExpressions.Regex.Matches(xTesto, "AUTORIZZAZIONE N\.").Count)
+        StringAssert.DoesNotContain("APRILE", xTesto)
+
+        Clic(F, "Button1")
+        Assert.AreEqual("MARZO      2027", Scalare(DB, "SELECT MesePartenza FROM Categorie"))
+    End Sub
+
+    ' Choosing a category puts its stored scheda on the card, or an empty card.
+    <Test>
+    Public Sub ChosenCategory_ShowsItsStoredScheda_OrAnEmptyCard()
+        Riga("A1", "100")
+        Clic(F, "BSalvaNomeScheda")
+        Clic(F, "ButtSalvaScheda")
+        Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, TipoFornitura, MesePartenza, Periodi, AttivoAN, NonCodiceN, Quota, NomeScheda) VALUES ('RSS MRA 80A01 H501 UTALASSEMICO', 'MENSILE', 'MARZO      2026', '1', 'N', 'N', '0', '')")
+        Tasto(T("tCodiceFiscale"), Keys.Enter)
+        Dim xLista As ListBox = CType(T("Lista_CAT"), ListBox)
+        Dim xScheda As DataGridView = CType(T("DgvScheda"), DataGridView)
+        xLista.SelectedIndex = 1
+        Assert.AreEqual(0, xScheda.Rows.Count)
+        Assert.AreEqual("", T("tNomeScheda").Text)
+        xLista.SelectedIndex = 0
+        Assert.AreEqual(1, xScheda.Rows.Count)
+        Assert.AreEqual("1", T("tNomeScheda").Text)
+        Assert.AreEqual("50,00", T("LTotaleScheda").Text)
     End Sub
 
 End Class

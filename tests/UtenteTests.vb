@@ -68,8 +68,10 @@ Public Class UtenteTests
         Clic(F, "ButtSalvaAnagrafica")
         Dim xCat As ComboBox = CType(T("ComboCAT"), ComboBox)
         xCat.SelectedIndex = xCat.Items.IndexOf("DIABETICO")
+        T("tPeriodi").Text = "2"
         T("ComboTipoFornitura").Text = "TRIMESTRALE"
-        Assert.AreEqual("3", T("tPeriodi").Text)
+        Assert.AreEqual("2", T("tPeriodi").Text, "the type leaves the periods")
+        Assert.AreEqual("TRIMESTRALE", T("LTipoFornitura").Text)
         T("ComboInizioFornitura").Text = "GEN 2026"
         Assert.AreEqual("GENNAIO    2026", T("ComboInizioFornitura").Text)
         Clic(F, "ButtSalvaCategoria")
@@ -83,7 +85,7 @@ Public Class UtenteTests
         Assert.AreEqual("TRIMESTRALE", T("ComboTipoFornitura").Text)
         T("ComboTipoFornitura").Text = "MENSILE"
         Clic(F, "ButtSalvaCategoria")
-        Assert.AreEqual("1", Scalare(DB, "SELECT Periodi FROM Categorie"))
+        Assert.AreEqual("MENSILE|2", Scalare(DB, "SELECT TipoFornitura || '|' || Periodi FROM Categorie"))
         Assert.AreEqual("1", Scalare(DB, "SELECT COUNT(*) FROM Categorie"))
 
         Risposta = DialogResult.Yes

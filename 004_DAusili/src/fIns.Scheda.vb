@@ -10,8 +10,9 @@ Partial Public Class fIns
         LTipoFornitura.Text = If(RecCat.TipoFornitura.Trim = "", "_", RecCat.TipoFornitura.Trim)
         tPeriodi_2.Text = RecCat.Periodi.Trim
         tNomeScheda.Text = RecCat.NomeScheda.Trim
+        If RecCat.NomeScheda.Trim = "" Then Scheda_Vuota() Else Carica_Scheda(RecCat.NomeScheda.Trim)
         If RecCat.MesePartenza.Trim <> "" Then LabelMesePartenza.Text = RecCat.MesePartenza
-        ' A new date shows the movements through dData_Mov.TextChanged; the same date does it here.
+        ' A new date shows the movements through dData_Mov's change handler; the same date does it here.
         If IsDate("1 " & RecCat.MesePartenza) AndAlso CDate("1 " & RecCat.MesePartenza) <> dData_Mov.Value Then
             dData_Mov.Value = CDate("1 " & RecCat.MesePartenza)
         Else
@@ -130,7 +131,7 @@ Partial Public Class fIns
         ButtSchedaVuota.Visible = False
     End Sub
 
-    Private Sub dData_Mov_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dData_Mov.TextChanged
+    Private Sub dData_Mov_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dData_Mov.TextChanged, dData_Mov.ValueChanged
         Mostra_Mov_Esistente()
     End Sub
 
@@ -171,9 +172,9 @@ Partial Public Class fIns
         For k As Integer = 0 To xCopie - 1
             xMesi.Add(xPartenza.AddMonths(k * Passo_Fornitura()))
         Next
-        ' A month already recorded is replaced only when the user says so.
+        ' Each month once, however many forms carry it; one already recorded is replaced only when the user says so.
         Dim xDaRegistrare As New List(Of Date)
-        For Each xMese As Date In xMesi
+        For Each xMese As Date In xMesi.Distinct
             If claIO.Se_Mov_Esistente(xMese, USR, RecAna.CodiceFiscale, Categoria_Corrente, "7") Then
                 If MsgBox(UCase(Format(xMese, "MMMM yyyy")) & " GIA' INSERITO!" & vbLf & vbLf & "SOSTITUISCO?", MsgBoxStyle.YesNo, "Scelta") <> MsgBoxResult.Yes Then Continue For
                 claIO.Cancella_MeseAnno(xMese, RecAna.CodiceFiscale, Categoria_Corrente, USR, "7")
@@ -222,7 +223,7 @@ Partial Public Class fIns
     ' Assegna Mese Partenza: the category starts again after the months issued.
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Mesi_Stampati.Count = 0 Or Not USR.Se_Cat_Trovata Then Exit Sub
-        Dim xNuovo As Date = Mesi_Stampati.Last.AddMonths(Math.Max(Passo_Fornitura(), 1))
+        Dim xNuovo As Date = Mesi_Stampati.Last.AddMonths(Math.Max(Mesi_Periodo(LTipoFornitura.Text), 1))
         RecCat.MesePartenza = UCase(Format(xNuovo, "MMMM")).PadRight(10) & " " & Format(xNuovo, "yyyy")
         claIO.Update_Categorie(RecCat, USR, "7", "MESE DI PARTENZA")
         LabelMesePartenza.Text = RecCat.MesePartenza

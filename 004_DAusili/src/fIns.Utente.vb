@@ -168,8 +168,7 @@ Partial Public Class fIns
     End Sub
 
     Private Sub ComboTipoFornitura_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboTipoFornitura.TextChanged
-        Dim xMesi As Integer = Mesi_Periodo(ComboTipoFornitura.Text)
-        If xMesi > 0 Then tPeriodi.Text = xMesi.ToString
+        LTipoFornitura.Text = If(ComboTipoFornitura.Text.Trim = "", "_", ComboTipoFornitura.Text.Trim)
     End Sub
 
     Private Sub tPeriodi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tPeriodi.TextChanged
