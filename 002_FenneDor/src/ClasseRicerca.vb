@@ -150,6 +150,7 @@ Public Class ClasseRicerca
         '
         Dim xFrmCont As New Mov
         xFrmCont.ShowDialog()
+        xFrmCont.Dispose()
     End Sub
 
 
@@ -163,6 +164,7 @@ Public Class ClasseRicerca
 
         Dim FrRcVerb As New RicercaConti
         FrRcVerb.ShowDialog()
+        FrRcVerb.Dispose()
 
         ' The caller's object is the same instance, so it keeps the Valore fields the form set.
         ' These three fields come back empty.
@@ -184,6 +186,7 @@ Public Class ClasseRicerca
             xFrmCont.ShowDialog()
         Catch ex As Exception
         End Try
+        xFrmCont.Dispose()
     End Sub
 
     Public Sub Apri_Form_Controllo_Statistica(ByRef xUser_Passo As IXVOVEX.ClaUtili.cUser)
@@ -191,6 +194,7 @@ Public Class ClasseRicerca
         '
         Dim xFrmCont As New Statistica
         xFrmCont.ShowDialog()
+        xFrmCont.Dispose()
     End Sub
 
     ''' <summary>
@@ -201,5 +205,6 @@ Public Class ClasseRicerca
         '
         Dim xFrmCont As New Mov
         xFrmCont.ShowDialog()
+        xFrmCont.Dispose()
     End Sub
 End Class
