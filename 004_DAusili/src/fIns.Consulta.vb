@@ -112,6 +112,7 @@ Partial Public Class fIns
         ClaAusili.Modulo.Data_a = Data_A()
         Dim xLettera As New ClaAusili.Lettera
         xLettera.ShowDialog()
+        xLettera.Dispose()
     End Sub
 
 End Class
