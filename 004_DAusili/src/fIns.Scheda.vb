@@ -4,10 +4,9 @@ Partial Public Class fIns
     ' The months of the last print (what Button1 moves the start month past).
     Private Mesi_Stampati As New List(Of Date)
 
-    ' What the SCHEDA panel shows of the patient's category on screen.
+    ' What the SCHEDA panel shows of the patient's category on screen; the supply type comes with ComboTipoFornitura's handler.
     Private Sub Mostra_Categoria_Scheda()
         LTipoCategoria.Text = If(Categoria_Corrente = "", "_", Categoria_Corrente)
-        LTipoFornitura.Text = If(RecCat.TipoFornitura.Trim = "", "_", RecCat.TipoFornitura.Trim)
         tPeriodi_2.Text = RecCat.Periodi.Trim
         tNomeScheda.Text = RecCat.NomeScheda.Trim
         If RecCat.NomeScheda.Trim = "" Then Scheda_Vuota() Else Carica_Scheda(RecCat.NomeScheda.Trim)
