@@ -89,4 +89,40 @@ Public Class DatiTests
         Assert.AreEqual("Errore", Titoli.Last)
     End Sub
 
+    ' A quote is part of the value, not of the SQL: reading, listing and deleting by it.
+    <Test>
+    Public Sub ValuesWithAQuote_AreMatchedAsText()
+        Dim xCF As String = "D'A MRA 80A01 H501 U"
+        Assert.IsTrue(claIO.Insert_Anagrafica(New ClasRec.cRecANA With {.CodiceFiscale = xCF, .Nominativo = "D`AMICO"}, USR, "7"))
+        Dim xLetto As New ClasRec.cRecANA With {.CodiceFiscale = xCF}
+        Assert.IsTrue(claIO.Select_Anagrafica(xLetto, USR, "7"))
+        Assert.AreEqual("D`AMICO", xLetto.Nominativo)
+        Sql(USR, "INSERT INTO Ausili (Codice, Descrizione) VALUES ('L''1', 'LANCETTE')")
+        Dim xAus As New ClasRec.cRecAusili With {.Codice = "L'1"}
+        Assert.IsTrue(claIO.Select_Farmaco(xAus, USR, "7"))
+        Assert.AreEqual("LANCETTE", xAus.Descrizione)
+
+        For Each xM As String() In {({"M1", "01/01/2026", "GENNAIO    2026"}), ({"M2", "01/03/2026", "MARZO      2026"}), ({"M3", "01/04/2026", "APRILE     2026"})}
+            Sql(USR, "INSERT INTO Movimenti (CodiceMov_Rigo, TipoCategoria, Data, CodiceFiscale, DataMeseAnno, MeseAnno) VALUES ('" & xM(0) & "', 'DIABETICO', '" & xM(1) & "', 'D''A MRA 80A01 H501 U', '" & xM(1) & "', '" & xM(2) & "')")
+        Next
+        Dim xMov As New Cla_DaDt
+        Assert.IsTrue(claIO.Select_Movimenti(xMov, USR, "7", "", "", False, xCF, True))
+        Assert.AreEqual(3, xMov.Dt.Rows.Count)
+        claIO.Cancella_MeseAnno(New Date(2026, 4, 1), xCF, "DIABETICO", USR, "7")
+        Assert.AreEqual("M1,M2", Scalare(USR, "SELECT GROUP_CONCAT(CodiceMov_Rigo) FROM (SELECT CodiceMov_Rigo FROM Movimenti ORDER BY CodiceMov_Rigo)"))
+        Dim xLista As New ListBox
+        claIO.Cancella_Movimenti_Scomparso(New Date(2026, 1, 20), xCF, USR, xLista, True, "7")
+        Assert.IsTrue(xLista.Items.Cast(Of String).Any(Function(s) s.Contains("MARZO")))
+        Assert.IsFalse(Titoli.Contains("Errore"), String.Join(",", Titoli))
+    End Sub
+
+    ' Each district numbers its SESAT and FATER authorisations in its own series.
+    <Test>
+    Public Sub Max_Valore_Fater_Sesat_TakesTheDistrictsSeries()
+        USR.Distretto = "SOMMATINO"
+        Sql(USR, "INSERT INTO Anagrafiche (CodiceFiscale, nFater, nSesat) VALUES ('A', '1650003', '1650007'), ('B', '1610030', '1610020')")
+        Assert.AreEqual(1650004, claIO.Max_Valore_Fater_Sesat("INCONTINENTE", USR))
+        Assert.AreEqual(1650008, claIO.Max_Valore_Fater_Sesat("CATETERI STOMIE", USR))
+    End Sub
+
 End Class

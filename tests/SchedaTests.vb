@@ -139,4 +139,19 @@ Public Class SchedaTests
         Assert.AreEqual("50,00", T("LTotaleScheda").Text)
     End Sub
 
+    ' A card longer than a page of rows still finds the stored schede with the same rows.
+    <Test>
+    Public Sub LongCard_FindsItsStoredSchede()
+        For k As Integer = 1 To 32
+            Riga("A1", k.ToString)
+        Next
+        Assert.AreEqual(32, CType(T("DgvScheda"), DataGridView).Rows.Count)
+        Clic(F, "BSalvaNomeScheda")
+        Clic(F, "ButtSchedaVuota")
+        For k As Integer = 1 To 32
+            Riga("A1", k.ToString)
+        Next
+        Assert.IsTrue(CType(T("ListaSH"), ListBox).Items.Cast(Of String).Any(Function(s) s.StartsWith("1 ")), "found by its rows")
+    End Sub
+
 End Class

@@ -133,4 +133,16 @@ Public Class UtenteTests
         Assert.IsFalse(T("Panel_INC").Visible)
     End Sub
 
+    ' The next patient, a new one, takes nothing of the one read before.
+    <Test>
+    Public Sub NewPatientAfterAnother_TakesNoneOfItsNumbers()
+        Sql(DB, "INSERT INTO Anagrafiche (CodiceFiscale, Nominativo, Scomparso, nSesat) VALUES ('VRD GPP 70B02 B429 J', 'VERDI GIUSEPPE', 'False', '1610007')")
+        Codice("VRDGPP70B02B429J")
+        Assert.AreEqual("VERDI GIUSEPPE", T("tNominativo").Text)
+        Codice("RSSMRA80A01H501U")
+        T("tNominativo").Text = "ROSSI MARIO"
+        Clic(F, "ButtSalvaAnagrafica")
+        Assert.AreEqual("", Scalare(DB, "SELECT TRIM(nSesat) FROM Anagrafiche WHERE Nominativo = 'ROSSI MARIO'"))
+    End Sub
+
 End Class

@@ -114,7 +114,7 @@ Public Class ClaUtili
 
 
     '******************************************************************************************************************************
-    Public Function Read_DTT_01(ByRef xDTT As Cla_DaDt, ByRef xCn As OleDb.OleDbConnection, ByVal xSQL As String, xAzzera_0_1 As Byte, xTab_msg As String) As Byte
+    Public Function Read_DTT_01(ByRef xDTT As Cla_DaDt, ByRef xCn As OleDb.OleDbConnection, ByVal xSQL As String, xAzzera_0_1 As Byte, xTab_msg As String, ByVal ParamArray xValori() As String) As Byte
       '******************************************************************************************************************************
 
       If xAzzera_0_1 = 1 Then
@@ -135,6 +135,10 @@ Public Class ClaUtili
       '---legge
       Try
         xDTT.Da = New OleDbDataAdapter(xSQL, xCn)
+        ' The values of the ? in xSQL, in their order.
+        For Each xValore As String In xValori
+          xDTT.Da.SelectCommand.Parameters.AddWithValue("?", xValore)
+        Next
         ' The command builder supplies the insert, update and delete commands later used by
         ' Update_Dt_Changes.
         xDTT.Cb = New OleDbCommandBuilder(xDTT.Da)
@@ -229,7 +233,7 @@ Public Class ClaUtili
 
   Public Function Leggo_SQL_nRowInt_Dt(ByRef xUser As cUser, ByVal xSQL As String) As String
     '***********************************************************************************************************************
-    If Not xUser.Apri_DB(xUser.Cn, "DB") Then Return False
+    If Not xUser.Apri_DB(xUser.Cn, "DB") Then Return "ERR"
     Dim xDT As DataTable = New DataTable
     Dim xDA As OleDbDataAdapter
     xDA = New OleDbDataAdapter()

@@ -35,6 +35,7 @@ Public Class Elencos
             FileClose(1)
             MsgBox("FILE DI TESTO SCOMPARSI CREATO! " & xNomeFile, vbInformation, "Info")
         Catch ex As Exception
+            FileClose(1)
             MsgBox("Creazione file di testo fallita!" & vbLf & vbLf & ex.Message, vbCritical, "Errore")
         End Try
         ' The cursor is reset after both success and failure.

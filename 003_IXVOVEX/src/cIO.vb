@@ -78,9 +78,9 @@ Public Class cIO
     Public Function Select_Anagrafica(ByRef xRecAna As ClasRec.cRecANA, ByRef xUSR As ClaUtili.cUser, ByVal xCCC As String) As Boolean
         If Uscita(xCCC) Then Return False
         Dim SqlStringa As String = ""
-        SqlStringa = "SELECT nAutorizzazione, Scomparso, DataScomparso, Nominativo, Sesso, NatoIL, NatoA, IndirizzoN, ResidenteIN, Nota, Nota2, Telefono, nFater, nSesat, AltroNomeDestinazione, IndirizzoLocalita, NotaConsegna, TelConsegna, DataPrimaFornitura, DataVariaFornitura, DataVariaIndirizzo, DataValiditaSospensione, DataRiattivaFornitura, DataPrimaFornitura_sesat, DataVariaFornitura_sesat, DataVariaIndirizzo_sesat, DataValiditaSospensione_sesat, DataRiattivaFornitura_sesat FROM Anagrafiche WHERE CodiceFiscale = '" & xRecAna.CodiceFiscale & "';"
+        SqlStringa = "SELECT nAutorizzazione, Scomparso, DataScomparso, Nominativo, Sesso, NatoIL, NatoA, IndirizzoN, ResidenteIN, Nota, Nota2, Telefono, nFater, nSesat, AltroNomeDestinazione, IndirizzoLocalita, NotaConsegna, TelConsegna, DataPrimaFornitura, DataVariaFornitura, DataVariaIndirizzo, DataValiditaSospensione, DataRiattivaFornitura, DataPrimaFornitura_sesat, DataVariaFornitura_sesat, DataVariaIndirizzo_sesat, DataValiditaSospensione_sesat, DataRiattivaFornitura_sesat FROM Anagrafiche WHERE CodiceFiscale = ?;"
         xUSR.Se_Ana_Trovata = False
-        If xUSR.Read_DTT_01(xUSR.cANA, xUSR.Cn, SqlStringa, 1, "Anagrafiche") = 0 Then   ' errore o nessun rigo
+        If xUSR.Read_DTT_01(xUSR.cANA, xUSR.Cn, SqlStringa, 1, "Anagrafiche", xRecAna.CodiceFiscale) = 0 Then   ' errore o nessun rigo
             Select_Anagrafica = False
             Exit Function
         End If
@@ -137,9 +137,9 @@ Public Class cIO
         Dim xCambioIO As Boolean = False
 
 
-        xUSR.Sql2 = "SELECT Nominativo, Sesso, NatoIL, NatoA, Localita, Indirizzo FROM AnagraficheCL WHERE CodiceFiscale = '" & xTRV & "';"
+        xUSR.Sql2 = "SELECT Nominativo, Sesso, NatoIL, NatoA, Localita, Indirizzo FROM AnagraficheCL WHERE CodiceFiscale = ?;"
 
-        If xUSR.Read_DTT_01(xUSR.cCOMU, xUSR.CnCL, xUSR.Sql2, 1, "Anagrafiche Comune") = 0 Then Exit Sub ' errore o nessun rigo
+        If xUSR.Read_DTT_01(xUSR.cCOMU, xUSR.CnCL, xUSR.Sql2, 1, "Anagrafiche Comune", xTRV) = 0 Then Exit Sub ' errore o nessun rigo
         If xUSR.cCOMU.Dt.Rows.Count < 1 Then Exit Sub
 
         xCambioIO = True
@@ -189,9 +189,9 @@ Public Class cIO
         Select_AnagraficaFileCL = False
 
         Dim SQLStringa As String = ""
-        SQLStringa = "SELECT Nominativo, Sesso, NatoIL, NatoA, Localita, Indirizzo FROM AnagraficheCL WHERE CodiceFiscale = '" & xTRV & "';"
+        SQLStringa = "SELECT Nominativo, Sesso, NatoIL, NatoA, Localita, Indirizzo FROM AnagraficheCL WHERE CodiceFiscale = ?;"
 
-        If xUSR.Read_DTT_01(xUSR.cCOMU, xUSR.CnCL, SQLStringa, 1, "Comune") = 0 Then Exit Function ' errore o nessun rigo
+        If xUSR.Read_DTT_01(xUSR.cCOMU, xUSR.CnCL, SQLStringa, 1, "Comune", xTRV) = 0 Then Exit Function ' errore o nessun rigo
         If xUSR.cCOMU.Dt.Rows.Count < 1 Then Exit Function
 
         Select_AnagraficaFileCL = True
@@ -427,9 +427,9 @@ Public Class cIO
     Public Function Select_Farmaco(ByRef xRecAus As ClasRec.cRecAusili, ByRef xUSR As ClaUtili.cUser, ByVal xCCC As String) As Boolean
         If Uscita(xCCC) Then Return False
         Dim SqlStringa As String = ""
-        SqlStringa = "SELECT Descrizione, UM, PzConfezione, Valore, V1 FROM Ausili WHERE Codice = '" & xRecAus.Codice & "';"
+        SqlStringa = "SELECT Descrizione, UM, PzConfezione, Valore, V1 FROM Ausili WHERE Codice = ?;"
         xUSR.Se_Aus_Trovato = False
-        If xUSR.Read_DTT_01(xUSR.cAUS, xUSR.Cn, SqlStringa, 1, "Ausili") = 0 Then   ' errore o nessun rigo
+        If xUSR.Read_DTT_01(xUSR.cAUS, xUSR.Cn, SqlStringa, 1, "Ausili", xRecAus.Codice) = 0 Then   ' errore o nessun rigo
             Select_Farmaco = False
             Exit Function
         End If
@@ -553,7 +553,7 @@ Public Class cIO
             Try
                 xUSR.CMD = New OleDbCommand(xSqlString, xUSR.Cn)
                 AggiungiParametri(xUSR.CMD, _
-                    xNumScheda.PadRight(15) & (x + 1).ToString, _
+                    xNumScheda.PadRight(15) & (x + 1).ToString.PadLeft(3), _
                     xNumScheda, _
                     xNomeCategoria, _
                     xDgvScheda.Item("Codice", x).Value.ToString, _
@@ -583,7 +583,7 @@ Public Class cIO
         Dim xPU As Decimal
         Dim xTotaleRigo As Decimal
 
-        xSqlString = "SELECT NomeScheda, Codice, Descrizione, UM, Qta FROM Schede WHERE NomeScheda = '" & xNomeScheda & "' ORDER BY NomeScheda_nRiga;"
+        xSqlString = "SELECT NomeScheda, Codice, Descrizione, UM, Qta FROM Schede WHERE NomeScheda = ? ORDER BY NomeScheda_nRiga;"
 
         If SeCaricoDgv = True Then
             For x = xDgvScheda.Rows.Count - 1 To 0 Step -1    ' X = intero , From - to , passo ( meno1 al contrario)
@@ -598,7 +598,7 @@ Public Class cIO
 
         If xUSR.Apri_DB(xUSR.Cn, "Schede") = False Then Exit Sub
 
-        If xUSR.Read_DTT_01(c_SH, xUSR.Cn, xSqlString, 1, "Schede") = 0 Then Exit Sub ' errore o nessun rigo
+        If xUSR.Read_DTT_01(c_SH, xUSR.Cn, xSqlString, 1, "Schede", xNomeScheda) = 0 Then Exit Sub ' errore o nessun rigo
         If c_SH.Dt.Rows.Count < 1 Then Exit Sub
 
         xCampoScheda = ""  ' NomeScheda
@@ -657,8 +657,8 @@ Public Class cIO
         If Uscita(xCCC) Then Exit Sub
         Dim xSqlString As String = ""
         Dim rq As Integer
-        xSqlString = "SELECT Codice, TQta, Mese1, Mese2, Mese3, Mese4, Mese5, Mese6, Mese7, Mese8, Mese9, Mese10, Mese11, Mese12, Mese13, Mese14, Mese15, Mese16, Mese17, Mese18, Mese19, Mese20, Mese21, Mese22, Mese23, Mese24 FROM DistrMese WHERE CodFarmaco_TQta = '" & xCodice & xQta & "';"
-        If xUSR.Read_DTT_01(c_Distr, xUSR.Cn, xSqlString, 1, "Distribuzione") = 0 Then Exit Sub ' errore o nessun rigo
+        xSqlString = "SELECT Codice, TQta, Mese1, Mese2, Mese3, Mese4, Mese5, Mese6, Mese7, Mese8, Mese9, Mese10, Mese11, Mese12, Mese13, Mese14, Mese15, Mese16, Mese17, Mese18, Mese19, Mese20, Mese21, Mese22, Mese23, Mese24 FROM DistrMese WHERE CodFarmaco_TQta = ?;"
+        If xUSR.Read_DTT_01(c_Distr, xUSR.Cn, xSqlString, 1, "Distribuzione", xCodice & xQta) = 0 Then Exit Sub ' errore o nessun rigo
         If c_Distr.Dt.Rows.Count < 1 Then Exit Sub
         rq = xDgvDistr.Rows.Count
         xDgvDistr.Rows.Add()
@@ -731,8 +731,8 @@ Public Class cIO
 
         Dim xArray_0 As New ArrayList
 
-        xSqlString = "SELECT DISTINCT NomeScheda FROM Schede WHERE Codice = '" & xCodiceFarmaco & "'AND Qta = '" & xQtaFarmaco & "';"
-        If xUSR.Read_DTT_01(c_Scheda, xUSR.Cn, xSqlString, 1, "Schede") = 0 Then Exit Sub ' errore o nessun rigo
+        xSqlString = "SELECT DISTINCT NomeScheda FROM Schede WHERE Codice = ? AND Qta = ?;"
+        If xUSR.Read_DTT_01(c_Scheda, xUSR.Cn, xSqlString, 1, "Schede", xCodiceFarmaco, xQtaFarmaco) = 0 Then Exit Sub ' errore o nessun rigo
         If c_Scheda.Dt.Rows.Count < 1 Then Exit Sub ' nessun rigo
         For x = 0 To c_Scheda.Dt.Rows.Count - 1
             c_Scheda.Dro = c_Scheda.Dt.Rows(x)
@@ -761,15 +761,15 @@ Public Class cIO
             c_Nomi_Schede.Dt.Clear()
         Catch ex As Exception
         End Try
-        ReDim xCod(0 To 30)
-        ReDim xQta(0 To 30)
+        ReDim xCod(0 To xDg.Rows.Count)
+        ReDim xQta(0 To xDg.Rows.Count)
 
         For x = 0 To xDg.Rows.Count - 1
             xCod(x) = xDg.Item("Codice", x).Value.ToString
             xQta(x) = xDg.Item("Qta", x).Value.ToString
             xSqlString = ""
-            xSqlString = "SELECT DISTINCT NomeScheda FROM Schede WHERE Codice = '" & xCod(x) & "'AND Qta = '" & xQta(x) & "';"
-            If xUSR.Read_DTT_01(c_Nomi_Schede, xUSR.Cn, xSqlString, 0, "Schede") = 0 Then Exit Sub ' errore
+            xSqlString = "SELECT DISTINCT NomeScheda FROM Schede WHERE Codice = ? AND Qta = ?;"
+            If xUSR.Read_DTT_01(c_Nomi_Schede, xUSR.Cn, xSqlString, 0, "Schede", xCod(x), xQta(x)) = 0 Then Exit Sub ' errore
         Next
 
         If c_Nomi_Schede.Dt.Rows.Count < 1 Then Exit Sub ' nessun rigo
@@ -814,9 +814,9 @@ Public Class cIO
     Public Sub CaricaSchedaEsiste_Lista(ByVal xNomeScheda As String, ByRef xLista As ListBox, ByRef xUSR As ClaUtili.cUser, ByVal xCCC As String)
         If Uscita(xCCC) Then Exit Sub
         Dim xSqlString As String = ""
-        xSqlString = "SELECT NomeScheda, Codice, Descrizione, UM, Qta FROM Schede WHERE NomeScheda = '" & xNomeScheda & "' ORDER BY NomeScheda_nRiga;"
+        xSqlString = "SELECT NomeScheda, Codice, Descrizione, UM, Qta FROM Schede WHERE NomeScheda = ? ORDER BY NomeScheda_nRiga;"
 
-        If xUSR.Read_DTT_01(c_Scheda_Esiste, xUSR.Cn, xSqlString, 1, "Schede") = 0 Then Exit Sub ' errore o nessun rigo
+        If xUSR.Read_DTT_01(c_Scheda_Esiste, xUSR.Cn, xSqlString, 1, "Schede", xNomeScheda) = 0 Then Exit Sub ' errore o nessun rigo
         If c_Scheda_Esiste.Dt.Rows.Count < 1 Then Exit Sub ' nessun rigo
 
         Dim xCampoScheda As String = ""  ' NomeScheda
@@ -852,8 +852,8 @@ Public Class cIO
     Public Sub LeggoSchemaDistributivoDGV(ByVal xCodice As String, ByRef xUSR As ClaUtili.cUser, ByRef xDgvDistr As DataGridView, ByVal xCCC As String)
         If Uscita(xCCC) Then Exit Sub
         Dim xSqlString As String = ""
-        xSqlString = "SELECT CodFarmaco_TQta, Codice, TQta, Mese1, Mese2, Mese3, Mese4, Mese5, Mese6, Mese7, Mese8, Mese9, Mese10, Mese11, Mese12, Mese13, Mese14, Mese15, Mese16, Mese17, Mese18, Mese19, Mese20, Mese21, Mese22, Mese23, Mese24 FROM DistrMese WHERE Codice = '" & xCodice & "';"
-        xUSR.Read_DTT_01(xUSR.cDIST, xUSR.Cn, xSqlString, 1, "Distribuzione Mese")
+        xSqlString = "SELECT CodFarmaco_TQta, Codice, TQta, Mese1, Mese2, Mese3, Mese4, Mese5, Mese6, Mese7, Mese8, Mese9, Mese10, Mese11, Mese12, Mese13, Mese14, Mese15, Mese16, Mese17, Mese18, Mese19, Mese20, Mese21, Mese22, Mese23, Mese24 FROM DistrMese WHERE Codice = ?;"
+        xUSR.Read_DTT_01(xUSR.cDIST, xUSR.Cn, xSqlString, 1, "Distribuzione Mese", xCodice)
         Try
             xDgvDistr.DataSource = xUSR.cDIST.Dt
         Catch ex As Exception
@@ -906,8 +906,8 @@ Public Class cIO
 
         If xConta < 1 Then Exit Sub
         Dim c_M As New Cla_DaDt
-        xSt = "SELECT CodiceMov_Rigo, CodiceFiscale FROM Movimenti WHERE CodiceFiscale = '" & xCF & "' AND TipoCategoria LIKE '" & xTipoCategoria & "%' AND MeseAnno LIKE '%" & xAnnoMese & "%'"
-        If xUSR.Read_DTT_01(c_M, xUSR.Cn, xSt, 0, "Movimenti") = 0 Then
+        xSt = "SELECT CodiceMov_Rigo, CodiceFiscale FROM Movimenti WHERE CodiceFiscale = ? AND TipoCategoria LIKE ? AND MeseAnno LIKE ?"
+        If xUSR.Read_DTT_01(c_M, xUSR.Cn, xSt, 0, "Movimenti", xCF, xTipoCategoria & "%", "%" & xAnnoMese & "%") = 0 Then
             ' errore o nessun rigo
             c_M.DDisponi(c_M)
             Exit Sub
@@ -951,11 +951,11 @@ Public Class cIO
         If Se_Lista_Cancello = True Then
 
             xx = ""
-            xx = "SELECT DataMeseAnno, TipoCategoria, MeseAnno, Codice FROM Movimenti WHERE CodiceFiscale = '" & xCF & "' AND CDATE(DataMeseAnno) >= CDATE('" & MM_AA_Inizio & "') ORDER BY TipoCategoria, CDATE(DataMeseAnno);"
+            xx = "SELECT DataMeseAnno, TipoCategoria, MeseAnno, Codice FROM Movimenti WHERE CodiceFiscale = ? AND CDATE(DataMeseAnno) >= CDATE(?) ORDER BY TipoCategoria, CDATE(DataMeseAnno);"
 
 
             xLista.Items.Clear()
-            If xUSR.Read_DTT_01(c_Mov, xUSR.Cn, xx, 1, "Movimenti") = 0 Then Exit Sub ' errore o nessun rigo
+            If xUSR.Read_DTT_01(c_Mov, xUSR.Cn, xx, 1, "Movimenti", xCF, MM_AA_Inizio) = 0 Then Exit Sub ' errore o nessun rigo
             If c_Mov.Dt.Rows.Count < 1 Then Exit Sub ' nessun rigo
             Dim xTipoCat As String = ""
             Dim xAnnoMese As String = ""
@@ -1031,7 +1031,7 @@ Public Class cIO
 
         Dim xRig As DataRow
 
-        xSqlstringa = "SELECT MeseAnno FROM Movimenti WHERE CodiceFiscale = ? AND TipoCategoria = ?;"
+        xSqlstringa = "SELECT MeseAnno FROM Movimenti WHERE CodiceFiscale = ? AND TipoCategoria = ? ORDER BY CDATE(DataMeseAnno);"
 
         If xUSR.Apri_DB(xUSR.Cn, "Movimenti") = False Then Return ""
 
@@ -1059,23 +1059,27 @@ Public Class cIO
         Const BTTN_NO As Boolean = False
         If xCCC <> "7" Then Return False
         Dim xSqlString As String = ""
+        Dim xValori() As String = {}
 
         If Se_CodiceFiscale = False Then
             Select Case Se_Data_01
                 Case BTTN_NO    ' Lo legge in base alla parte 02
-                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CDATE(Movimenti.Data) >= CDATE('" & xData_Da & "') AND CDATE(Movimenti.Data) <= CDATE('" & xData_a & "') ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CDATE(Movimenti.Data) >= CDATE(?) AND CDATE(Movimenti.Data) <= CDATE(?) ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xValori = New String() {xData_Da, xData_a}
 
                 Case BTTN_SI ' lo legge in base alla parte 03
-                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE DataMeseAnno LIKE '" & xGG_CodiceFiscale & "%' ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE DataMeseAnno LIKE ? ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xValori = New String() {xGG_CodiceFiscale & "%"}
 
             End Select
         End If
 
         If Se_CodiceFiscale = True Then
-            xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CodiceFiscale = '" & xGG_CodiceFiscale & "' ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+            xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CodiceFiscale = ? ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+            xValori = New String() {xGG_CodiceFiscale}
         End If
 
-        If xUser.Read_DTT_01(xMOV2, xUser.Cn, xSqlString, 1, "Movimenti") = 0 Then
+        If xUser.Read_DTT_01(xMOV2, xUser.Cn, xSqlString, 1, "Movimenti", xValori) = 0 Then
             Select_Movimenti = False
             Exit Function
         End If
@@ -1092,23 +1096,27 @@ Public Class cIO
 
         If xCCC <> "7" Then Return False
         Dim xSqlString As String = ""
+        Dim xValori() As String = {}
 
         If Se_CodiceFiscale = False Then
             Select Case Se_Data_01
                 Case BTTN_NO    ' Lo legge in base alla parte 02
-                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CDATE(Movimenti.DataMeseAnno) >= CDATE('" & xData_Da & "') AND CDATE(Movimenti.DataMeseAnno) <= CDATE('" & xData_a & "') ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CDATE(Movimenti.DataMeseAnno) >= CDATE(?) AND CDATE(Movimenti.DataMeseAnno) <= CDATE(?) ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xValori = New String() {xData_Da, xData_a}
 
                 Case BTTN_SI ' lo legge in base alla parte 03
-                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE DataMeseAnno LIKE '" & xGG_CodiceFiscale & "%' ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE DataMeseAnno LIKE ? ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+                    xValori = New String() {xGG_CodiceFiscale & "%"}
 
             End Select
         End If
 
         If Se_CodiceFiscale = True Then
-            xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CodiceFiscale = '" & xGG_CodiceFiscale & "' ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+            xSqlString = "SELECT TipoCategoria, CodiceFiscale, Data, DataMeseAnno, TipoFornitura, Periodo, MeseAnno, Codice, Qta, TotaleRigo, CodiceMov_Rigo FROM Movimenti WHERE CodiceFiscale = ? ORDER BY TipoCategoria, CodiceFiscale, CDATE(DataMeseAnno), CodiceMov_Rigo;"
+            xValori = New String() {xGG_CodiceFiscale}
         End If
 
-        If xUser.Read_DTT_01(xMOV2, xUser.Cn, xSqlString, 1, "Movimenti") = 0 Then
+        If xUser.Read_DTT_01(xMOV2, xUser.Cn, xSqlString, 1, "Movimenti", xValori) = 0 Then
             Select_Movimenti_Data_Riferimento = False
             Exit Function
         End If
@@ -1134,6 +1142,7 @@ Public Class cIO
         Catch ex As Exception
             System.Windows.Forms.Cursor.Current = Cursors.Default
             MsgBox("ERRORE DI CANCELLAZIONE!", MsgBoxStyle.Information, "Info")
+            Return False
         End Try
         Return True
     End Function
@@ -1204,13 +1213,14 @@ Public Class cIO
 
         Select Case Mid(xCAT, 1, 8)
             Case "INCONTIN"
-                xSql = xSql & "WHERE nFater LIKE '" & Mid(CStr(xRes), 1, 3).ToString & "%';"
+                xSql = xSql & "WHERE nFater LIKE ?;"
             Case Else
-                xSql = xSql & "WHERE nSesat LIKE '161%';"
+                xSql = xSql & "WHERE nSesat LIKE ?;"
         End Select
         If xUSR.Apri_DB(xUSR.Cn, "Anagrafiche") = False Then Return 0 ' esce male
         Try
             xUSR.CMD = New OleDb.OleDbCommand(xSql, xUSR.Cn)
+            AggiungiParametri(xUSR.CMD, Mid(CStr(xRes), 1, 3) & "%")
             xnn = xUSR.CMD.ExecuteScalar
         Catch ex As Exception
 

@@ -143,10 +143,12 @@ Public Class ClasRec
             RecAna.Nota2 = ""
             RecAna.Telefono = ""
             RecAna.nFater = ""
+            RecAna.nSesat = ""
             RecAna.AltroNomeDestinazione = ""
             RecAna.IndirizzoLocalita = ""
             RecAna.NotaConsegna = ""
             RecAna.TelConsegna = ""
+            RecAna.TelefonoDestinatario = ""
             RecAna.DataPrimaFornitura = ""
             RecAna.DataVariaFornitura = ""
             RecAna.DataVariaIndirizzo = ""
@@ -237,6 +239,7 @@ Public Class ClasRec
             RecMov.Codice = ""
             RecMov.Qta = "1"
             RecMov.Valore = "0"
+            RecMov.Nome_Mese = ""
 
         End Sub
     End Class
