@@ -52,6 +52,15 @@ Public Class ConsultaTests
         Dim xFile As String = IO.File.ReadAllText("FileDiTesto\Totali.txt")
         StringAssert.Contains("A1              STRISCE", xFile)
         StringAssert.Contains("PANNOLONI", xFile)
+
+        ' A row that cannot be written fails the file, and lets the next save write it.
+        Dim xTot As DataGridView = CType(T("DgvTotFarmaco"), DataGridView)
+        xTot.Rows(1).Cells("DescrizioneC").Value = Nothing
+        Clic(F, "ButtSalvaTotaliTesto")
+        Assert.AreEqual("Errore", Titoli.Last)
+        xTot.Rows(1).Cells("DescrizioneC").Value = "PANNOLONI"
+        Clic(F, "ButtSalvaTotaliTesto")
+        Assert.AreEqual("Info", Titoli.Last)
     End Sub
 
     <Test>

@@ -154,4 +154,86 @@ Public Class SchedaTests
         Assert.IsTrue(CType(T("ListaSH"), ListBox).Items.Cast(Of String).Any(Function(s) s.StartsWith("1 ")), "found by its rows")
     End Sub
 
+    ' Aids C01 to C16 at 1,00, each a line "AUSILIO nn" on the card.
+    Private Sub Ausili_Numerati(ByVal xQuanti As Integer)
+        For k As Integer = 1 To xQuanti
+            Sql(DB, "INSERT INTO Ausili (Codice, Descrizione, UM, PzConfezione, Valore) VALUES ('C" & Format(k, "00") & "', 'AUSILIO " & Format(k, "00") & "', 'PZ', '1', '1,00')")
+        Next
+    End Sub
+
+    Private Function Stampa_Pdf() As String
+        CType(T("ChStampaAnteprima"), CheckBox).Checked = False
+        Dim xPrima As String() = PdfPresenti()
+        Clic(F, "ButtStampa")
+        Return PdfDopo(xPrima)
+    End Function
+
+    Private Function Volte(ByVal xTesto As String, ByVal xCosa As String) As Integer
+        Return Text.RegularExpressions.Regex.Matches(xTesto, xCosa).Count
+    End Function
+
+    ' A list one item longer than a page, on the form with its stub (12 a page) and on the single-page one (15).
+    <Test>
+    Public Sub LongList_EveryItemOnEveryForm()
+        Ausili_Numerati(16)
+        For k As Integer = 1 To 13
+            Riga("C" & Format(k, "00"), "1")
+        Next
+        Dim xTesto As String = Stampa_Pdf()
+        Assert.AreEqual(4, Volte(xTesto, "AUSILIO 01"), "2 forms, each with its stub")
+        Assert.AreEqual(4, Volte(xTesto, "AUSILIO 13"))
+
+        Sql(DB, "INSERT INTO Categorie (CodiceFiscaleCategoria, TipoFornitura, MesePartenza, Periodi, AttivoAN, NonCodiceN, Quota, NomeScheda) VALUES ('RSS MRA 80A01 H501 UINCONTINENTE', 'MENSILE', 'MARZO      2026', '1', 'N', 'N', '0', '')")
+        Tasto(T("tCodiceFiscale"), Keys.Enter)
+        CType(T("Lista_CAT"), ListBox).SelectedIndex = 1
+        For k As Integer = 1 To 16
+            Riga("C" & Format(k, "00"), "1")
+        Next
+        xTesto = Stampa_Pdf()
+        Assert.AreEqual(1, Volte(xTesto, "AUSILIO 01"))
+        Assert.AreEqual(1, Volte(xTesto, "AUSILIO 16"))
+    End Sub
+
+    ' Nine aids with a plan: each is drawn and kept for the receipt once a form, over three months.
+    <Test>
+    Public Sub SeveralPlans_EachAidOnceAForm()
+        Ausili_Numerati(9)
+        For k As Integer = 1 To 9
+            Sql(DB, "INSERT INTO DistrMese (CodFarmaco_TQta, Codice, TQta, Mese1, Mese2, Mese3) VALUES ('C0" & k & "12', 'C0" & k & "', '12', '4', '4', '4')")
+            Riga("C0" & k, "12")
+        Next
+        Clic(F, "BSalvaNomeScheda")
+        Assert.AreEqual(9, CType(T("DgvDistr"), DataGridView).Rows.Count)
+        T("tPeriodi_2").Text = "3"
+        Dim xTesto As String = Stampa_Pdf()
+        Assert.IsFalse(Titoli.Contains("Errore"), "no error box")
+        StringAssert.Contains("MAGGIO 2026", xTesto)
+        Assert.AreEqual(6, Volte(xTesto, "AUSILIO 03"), "3 forms, each with its stub")
+    End Sub
+
+    ' Printing from the preview prints the forms from the first, as previewed.
+    <Test>
+    Public Sub PrintFromThePreview_PrintsEveryForm()
+        Riga("A1", "100")
+        Dim xPrima As String() = PdfPresenti()
+        Dim xT As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler xT.Tick, Sub()
+                                Dim xD As PrintPreviewDialog = Application.OpenForms.OfType(Of PrintPreviewDialog).FirstOrDefault
+                                ' Print once the preview shows the forms (it has gone through the card's rows).
+                                If xD Is Nothing OrElse CType(T("ListaSH"), ListBox).SelectedIndex < 0 Then Return
+                                xT.Stop()
+                                ' Mono's preview has a Print button that does nothing: the test does what it does on .NET.
+                                xD.Document.PrintController = New Printing.StandardPrintController
+                                xD.Document.Print()
+                                xD.Close()
+                            End Sub
+        xT.Start()
+        CType(T("ChStampaAnteprima"), CheckBox).Checked = True
+        Clic(F, "ButtStampa")
+        Dim xTesto As String = PdfDopo(xPrima)
+        StringAssert.Contains("MARZO 2026", xTesto)
+        StringAssert.Contains("APRILE 2026", xTesto)
+        Assert.AreEqual(4, Volte(xTesto, "STRISCE GLICEMIA"))
+    End Sub
+
 End Class

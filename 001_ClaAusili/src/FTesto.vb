@@ -53,6 +53,7 @@ Public Class FTesto
             End If
 
         Catch nError As Exception
+            FileClose(1)
             MsgBox("Creazione file Totali fallita!" & vbLf & vbLf & nError.Message, MsgBoxStyle.Critical, "Errore")
         End Try
     End Sub
@@ -91,6 +92,7 @@ Public Class FTesto
             FileClose(1)
             MsgBox("File Elenco creato!", MsgBoxStyle.Information, "Info")
         Catch nError As Exception
+            FileClose(1)
             MsgBox("Creazione file Elenco fallita!", MsgBoxStyle.Critical, "Errore")
         End Try
     End Sub

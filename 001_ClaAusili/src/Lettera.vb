@@ -24,9 +24,13 @@ Public Class Lettera
 
     Private Sub Carica_Logo_Intesta()
 
-        ' Image.FromFile keeps the file locked while the image is in use.
+        ' Image.FromFile keeps the file locked while the image is in use: until the form closes.
         Pic_Intesta.Image = Image.FromFile(USR.Unita & "Logo_Intesta.JPG")
 
+    End Sub
+
+    Private Sub Lettera_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If Pic_Intesta.Image IsNot Nothing Then Pic_Intesta.Image.Dispose()
     End Sub
 
 #End Region
@@ -84,6 +88,7 @@ Public Class Lettera
                             "Vuoi continuare lo stesso?", MsgBoxStyle.YesNo, "Scelta")
                 If rs = vbYes Then
                 Else
+                    USR.cMouse("D")
                     Exit Sub
                 End If
             Else

@@ -83,6 +83,16 @@ Public Class SupplyPrinter
         Next
     End Sub
     ''' <summary>
+    ''' Every run of a document starts from its first page: a print started from the preview goes
+    ''' through the pages again, so the cursors and rows the page handlers share start over.
+    ''' </summary>
+    Private Sub Inizio_Stampa(ByVal sender As Object, ByVal e As PrintEventArgs)
+        AzzeraMemRighe()
+        n12 = 0
+        RiepiloRicevuta = "Ricevuta di: "
+        cx = 0 : Count = 0 : i = 0 : Conta = 1
+    End Sub
+    ''' <summary>
     ''' True means stop: the form is printed only when the code is "7".
     ''' </summary>
     Private Function Uscita(ByVal CC As String) As Boolean
@@ -186,11 +196,12 @@ Public Class SupplyPrinter
         ' Here Conta becomes the page cursor, starting at the first filled slot.
         Conta = 1
 
-        If Not File.Exists(Unita & Nome_File_Lettera) Then Exit Sub
+        If Not File.Exists(Unita & Nome_File_Lettera) Then ImagLOGO.Dispose() : Exit Sub
 
         RichText_Lettera.LoadFile(Unita & Nome_File_Lettera)
 
         AddHandler MyLettera.PrintPage, AddressOf MyLettera_PrintPage
+        AddHandler MyLettera.BeginPrint, AddressOf Inizio_Stampa
 
         MyDoc.DefaultPageSettings.Landscape = False
 
@@ -214,6 +225,8 @@ Public Class SupplyPrinter
         End Select
 
         RemoveHandler MyLettera.PrintPage, AddressOf MyLettera_PrintPage
+        RemoveHandler MyLettera.BeginPrint, AddressOf Inizio_Stampa
+        ImagLOGO.Dispose()
 
     End Sub
 
@@ -337,6 +350,7 @@ Public Class SupplyPrinter
         ' The handler is attached for this run only and removed below, so repeated calls do not
         ' draw each page more than once.
         AddHandler MyDoc.PrintPage, AddressOf MyDoc_PrintPage
+        AddHandler MyDoc.BeginPrint, AddressOf Inizio_Stampa
 
         If pFlagORIZZONTALE = True Then
             MyDoc.DefaultPageSettings.Landscape = True
@@ -368,6 +382,7 @@ Public Class SupplyPrinter
         End Select
 
         RemoveHandler MyDoc.PrintPage, AddressOf MyDoc_PrintPage
+        RemoveHandler MyDoc.BeginPrint, AddressOf Inizio_Stampa
 
         MyDoc.DefaultPageSettings.Landscape = False
 
@@ -376,6 +391,7 @@ Public Class SupplyPrinter
     Private Sub StampaINC(ByVal xSC As Integer)
 
         AddHandler MyDocINC.PrintPage, AddressOf MyDocINC_PrintPage
+        AddHandler MyDocINC.BeginPrint, AddressOf Inizio_Stampa
 
         If pFlagORIZZONTALE = True Then
             MyDocINC.DefaultPageSettings.Landscape = True
@@ -405,6 +421,7 @@ Public Class SupplyPrinter
         End Select
 
         RemoveHandler MyDocINC.PrintPage, AddressOf MyDocINC_PrintPage
+        RemoveHandler MyDocINC.BeginPrint, AddressOf Inizio_Stampa
 
         MyDocINC.DefaultPageSettings.Landscape = False
 
@@ -430,8 +447,11 @@ Public Class SupplyPrinter
 
     End Sub
     Private Sub StampaCartaINC()
-
-        MyDocINC.Print()
+        Try
+            MyDocINC.Print()
+        Catch esp As Exception
+            MsgBox("Errore in fase di Stampa!" & vbLf & vbLf & esp.Message, MsgBoxStyle.Information, "Errore")
+        End Try
 
     End Sub
     Private Sub StampaCarta()
@@ -617,9 +637,9 @@ Public Class SupplyPrinter
 
         NR = pListaSH.Items.Count - 1
 
-        ' Rows per page here are the full LineePerPagina (15). Count is reset only when the next
-        ' copy starts.
+        ' Rows per page here are the full LineePerPagina (15), counted from each page's first.
         If i <= NR Then
+            Count = 0
             While Count < LineePerPagina
                 ' Setting SelectedIndex moves the selection in the caller's ListBox, since
                 ' pListaSH refers to that same control.
@@ -630,7 +650,7 @@ Public Class SupplyPrinter
                 y = y + xY
                 If i > NR Then Exit While
             End While
-            If i < NR Then
+            If i <= NR Then
                 e.HasMorePages = True
             Else
                 e.HasMorePages = False
@@ -647,7 +667,7 @@ Public Class SupplyPrinter
 
         ' Copies advance as on the standard form, and each copy repeats the whole item list.
         ' Nothing on this form varies with cx, so every copy prints the same.
-        If i >= NR Then
+        If i > NR Then
             While cx < Copie_da_stampare
                 pPagina = cx
                 pPagine = pnCopie.ToString
@@ -994,7 +1014,7 @@ Public Class SupplyPrinter
         NR = pListaSH.Items.Count - 1
 
         If i <= NR Then
-
+            Count = 0
 
             ' The standard form leaves room for three fewer rows than LineePerPagina, so 12 item
             ' rows per page.
@@ -1024,7 +1044,7 @@ Public Class SupplyPrinter
                 End If
                 Dim xTrovato As Boolean = False
                 Dim XIndice As Integer = 0
-                For xSTINGHE As Integer = 0 To pDgvDistr.Rows.Count - 1
+                If pDgvDistr.Rows.Count > 0 Then
 
 
                     xTrovato = False
@@ -1125,8 +1145,9 @@ Public Class SupplyPrinter
 
                                 ' Each stored row is the rebuilt item line, then the month name
                                 ' padded to 10, then the four-character year. The receipt page
-                                ' lists these rows. The array has slots 0 to 24, and the receipt
-                                ' prints only slots 0 to 12.
+                                ' lists these rows. The array grows to hold them all, and the
+                                ' receipt prints only slots 0 to 12.
+                                If n12 > UBound(Mem_Rigo_Nuovo) Then ReDim Preserve Mem_Rigo_Nuovo(n12)
                                 Mem_Rigo_Nuovo(n12) = xRiga_Parte_Tot & "  -  " & Mid(MeseAnno(cx), 1, MeseAnno(cx).Length - 4).PadRight(10) & Mid(MeseAnno(cx), MeseAnno(cx).Length - 3, 4)
                                 n12 += 1
 
@@ -1136,7 +1157,7 @@ Public Class SupplyPrinter
 
 
                     End If
-                Next
+                End If
 
                 ' Tot_Riga is local, so it totals only the rows drawn on this page.
                 Tot_Riga = Tot_Riga + (xQta * xPrezzo)
@@ -1147,7 +1168,7 @@ Public Class SupplyPrinter
 
                 If i > NR Then Exit While
             End While
-            If i < NR Then
+            If i <= NR Then
                 e.HasMorePages = True
             Else
                 e.HasMorePages = False
@@ -1186,7 +1207,7 @@ Public Class SupplyPrinter
         ' With a receipt, cx runs 0 to pnCopie; without one, it runs 0 to pnCopie - 1. Example:
         ' pnCopie 3 with a receipt gives four pages, three forms (cx 0 to 2) and one receipt (cx
         ' 3).
-        If i >= NR Then
+        If i > NR Then
             While cx < Copie_da_stampare
                 pPagina = cx
                 pPagine = pnCopie.ToString

@@ -19,11 +19,12 @@ Public Class cSchemaDistr
         Try
             Dim cmd As OleDbCommand = New OleDbCommand(SQL, xCnDISTR)
             cmd.Parameters.AddWithValue("?", xCodice & xQta)
-            Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleResult)
-            While dr.Read                'RICERCA
-                vSeEsiste = True
-                Exit While
-            End While
+            Using dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleResult)
+                While dr.Read                'RICERCA
+                    vSeEsiste = True
+                    Exit While
+                End While
+            End Using
         Catch ex As Exception
             MsgBox("Lettura schema distributivo fallito!", MsgBoxStyle.Critical, "Errore")
         Finally
