@@ -50,6 +50,7 @@ Public Class ClaCons
             Try
                 dBuffer = CDate(Data)
             Catch ex As Exception
+                dBuffer = Nothing
             End Try
 
             ' Both ends are inclusive, so a date equal to either bound is listed.
@@ -90,6 +91,7 @@ CATETER:
             Try
                 dBuffer_sesat = CDate(Data_sesat)
             Catch ex As Exception
+                dBuffer_sesat = Nothing
             End Try
 
             If dBuffer_sesat >= LaA_sesat And dBuffer_sesat <= LaDa_sesat Then

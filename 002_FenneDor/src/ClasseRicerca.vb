@@ -80,6 +80,7 @@ Public Class ClasseRicerca
         Catch ex As Exception
             ' On failure the Valore fields stay empty, as cleared above.
             DsCap.Dispose()
+            xCnDitte.Close()
             MsgBox("Lettura Comuni fallita!" & vbLf & vbLf & ex.Message, MsgBoxStyle.Critical, "Errore")
             Exit Sub
         End Try

@@ -206,30 +206,30 @@ Public Class Mov
     End Sub
 
     ''' <summary>
-    ''' The selection is checked at save time, so changing the combo after loading saves a different
-    ''' holder.
+    ''' The holder saved is the one whose table the grid shows, even when the combo was changed
+    ''' after loading.
     ''' </summary>
     Public Sub Aggiorna_DataBase()
         If Combo_DataBase.SelectedItem Is Nothing Then Return
 
-        If Combo_DataBase.SelectedItem.ToString = "ANAGRAFICHE" Then
+        If Dgv_Tab.DataSource Is cANA2.Dt Then
             ClaU.Update_Dt_Changes(cANA2, User.Cn, "Anagrafiche", 1)
         End If
 
-        If Combo_DataBase.SelectedItem.ToString = "AUSILI" Then
+        If Dgv_Tab.DataSource Is cAUSILI2.Dt Then
             ClaU.Update_Dt_Changes(cAUSILI2, User.Cn, "Ausili", 1)
         End If
 
-        If Combo_DataBase.SelectedItem.ToString = "CATEGORIE" Then
+        If Dgv_Tab.DataSource Is cCAT2.Dt Then
             ClaU.Update_Dt_Changes(cCAT2, User.Cn, "Categorie", 1)
         End If
 
-        If Combo_DataBase.SelectedItem.ToString = "MOVIMENTI" Then
+        If Dgv_Tab.DataSource Is cMOV2.Dt Then
             ClaU.Update_Dt_Changes(cMOV2, User.Cn, "Movimenti", 1)
 
         End If
 
-        If Combo_DataBase.SelectedItem.ToString = "SCHEDE" Then
+        If Dgv_Tab.DataSource Is cSCHEDE2.Dt Then
             ClaU.Update_Dt_Changes(cSCHEDE2, User.Cn, "schede", 1)
         End If
     End Sub
