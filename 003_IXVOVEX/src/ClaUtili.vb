@@ -92,7 +92,7 @@ Public Class ClaUtili
     Public Sub Chiudi_DB(ByRef xCn As OleDbConnection)
       Try
         xCn.Close()
-      Catch ex33 As Exception
+      Catch ex As Exception
         Beep()
       End Try
     End Sub
@@ -105,8 +105,8 @@ Public Class ClaUtili
         ' Only a Closed connection is opened. A connection in any other state is left as it is and
         ' True is returned.
         If xCn.State = ConnectionState.Closed Then xCn.Open()
-      Catch ex34 As Exception
-        MsgBox("Apertura " & xTab_msg & " fallita!" & vbLf & vbLf & ex34.Message, MsgBoxStyle.Critical, "Errore")
+      Catch ex As Exception
+        MsgBox("Apertura " & xTab_msg & " fallita!" & vbLf & vbLf & ex.Message, MsgBoxStyle.Critical, "Errore")
         Return False
       End Try
       Return True
@@ -127,7 +127,7 @@ Public Class ClaUtili
       '---apre DB
       Try
         If xCn.State = ConnectionState.Closed Then xCn.Open()
-      Catch ex5 As Exception
+      Catch ex As Exception
         MsgBox("Apertura " & xTab_msg & " fallita!", MsgBoxStyle.Critical, "Errore")
         Return 0
       End Try
@@ -143,8 +143,8 @@ Public Class ClaUtili
         ' Update_Dt_Changes.
         xDTT.Cb = New OleDbCommandBuilder(xDTT.Da)
         xDTT.Da.Fill(xDTT.Dt)
-      Catch ex11 As Exception
-        MsgBox("Lettura " & xTab_msg & " fallita!" & vbLf & xSQL & vbLf & vbLf & ex11.Message, MsgBoxStyle.Critical, "Errore")
+      Catch ex As Exception
+        MsgBox("Lettura " & xTab_msg & " fallita!" & vbLf & xSQL & vbLf & vbLf & ex.Message, MsgBoxStyle.Critical, "Errore")
         Return 0
       End Try
 
@@ -155,15 +155,15 @@ Public Class ClaUtili
 
   End Class
 
-  Private vv As String = Convert.ToChar(34)
+  Private Virgolette As String = ControlChars.Quote
   Public Function Update_Dt_Changes(ByRef xDTT As Cla_DaDt, ByRef xCn As OleDb.OleDbConnection, ByVal xTab_msg As String, xSe_Msg_Err0 As Byte) As Boolean
     Cursor.Current = Cursors.WaitCursor
 
     '---apre DB
     Try
       If xCn.State = ConnectionState.Closed Then xCn.Open()
-    Catch ex8 As Exception
-      MsgBox("Apertura " & xTab_msg & " fallita!" & vbLf & vbLf & ex8.Message, MsgBoxStyle.Critical, "Errore")
+    Catch ex As Exception
+      MsgBox("Apertura " & xTab_msg & " fallita!" & vbLf & vbLf & ex.Message, MsgBoxStyle.Critical, "Errore")
       Return False
     End Try
 
@@ -207,13 +207,12 @@ Public Class ClaUtili
 
 
   ''' <summary>
-  ''' Single quotes and the character held in vv both become character code 96, so the returned text
-  ''' contains neither.
+  ''' Single and double quotes both become character code 96, so the returned text contains neither.
   ''' </summary>
   Public Function CambiaApostrofo(xTesto As String) As String
     xTesto = xTesto.Replace("'", Convert.ToChar(96))
     Try
-      xTesto = xTesto.Replace(vv, Convert.ToChar(96))
+      xTesto = xTesto.Replace(Virgolette, Convert.ToChar(96))
     Catch ex As Exception
     End Try
     Return xTesto
@@ -226,7 +225,7 @@ Public Class ClaUtili
     Try
       ' DoEvents is only called while a message loop is running.
       If Application.MessageLoop Then Application.DoEvents()
-    Catch ex1 As Exception
+    Catch ex As Exception
     End Try
   End Sub
 
@@ -242,10 +241,10 @@ Public Class ClaUtili
       ' culture's group separator, or "ERR" on failure.
       xDA = New OleDbDataAdapter(xSQL, xUser.Cn)
       xDA.Fill(xDT)
-    Catch ex3 As OleDbException
+    Catch ex As OleDbException
       xDT.Dispose()
       xDA.Dispose()
-      MsgBox("Errore lettura movimenti" & vbLf & vbLf & ex3.Message, MsgBoxStyle.Critical, "Errore")
+      MsgBox("Errore lettura movimenti" & vbLf & vbLf & ex.Message, MsgBoxStyle.Critical, "Errore")
       Return "ERR"
     End Try
     '--trovato codice
@@ -336,9 +335,9 @@ Public Class ClaUtili
     ' The year here is irrelevant: only the 12 month names of the current culture are collected.
     ' Each name has a leading space and is padded to 10.
     xDT = "01/01/2012"
-    Dim W_1 As String = ""
+    Dim xNomiMesi As String = ""
     For i = 1 To 12
-      W_1 = W_1 & " " & UCase(Format(xDT, "MMMM").ToString).PadRight(10)
+      xNomiMesi = xNomiMesi & " " & UCase(Format(xDT, "MMMM").ToString).PadRight(10)
       xDT = xDT.AddMonths(1)
     Next
     Dim xMese As String = ""
@@ -354,14 +353,14 @@ Public Class ClaUtili
     End Try
     '---completo il mese abbreviato
     Try
-      ' A name shorter than 5 characters is completed by taking the 8 characters of W_1 where it
-      ' matches.
-      If xMese.Length < 5 Then xMese = Mid(W_1, W_1.IndexOf(xMese) + 1, 8)
+      ' A name shorter than 5 characters is completed by taking the 8 characters of xNomiMesi
+      ' where it matches.
+      If xMese.Length < 5 Then xMese = Mid(xNomiMesi, xNomiMesi.IndexOf(xMese) + 1, 8)
     Catch ex As Exception
       Return False
     End Try
     '---PROVA INCLUSIONE sarebbe l'area dato per buono (copre -11 +12 mese)
-    If W_1.IndexOf(xMese) < 1 Then Return False
+    If xNomiMesi.IndexOf(xMese) < 1 Then Return False
     '---Estraggo l'anno
     Dim xw_Anno As Integer = 0
     Try
@@ -418,7 +417,7 @@ Public Class ClaUtili
     '*************************************************************************************************************
     If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Or e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete _
       Or e.KeyCode = Keys.Next Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.F3 _
-      Or e.KeyValue = 39 Or e.KeyValue = 37 Or e.KeyValue = 8 Or e.KeyValue = 46 Then Exit Sub
+      Or e.KeyValue = Keys.Right Or e.KeyValue = Keys.Left Or e.KeyValue = Keys.Back Or e.KeyValue = Keys.Delete Then Exit Sub
     '---
     Dim AvvS As Boolean = False
     ' Navigation and editing keys have already left the sub. Anything outside the digit keys is
@@ -432,12 +431,12 @@ Public Class ClaUtili
       If AvvS Then
         ' A period or the keypad decimal key is swallowed and replaced by a comma through
         ' SendKeys.
-        If e.KeyValue = 190 Or e.KeyCode = Keys.Decimal Then
+        If e.KeyValue = Keys.OemPeriod Or e.KeyCode = Keys.Decimal Then
           e.SuppressKeyPress = True
           SendKeys.Send("{,}")
         End If
         ' A comma is accepted only while the text contains no comma yet.
-        If e.KeyValue = 188 Then
+        If e.KeyValue = Keys.Oemcomma Then
           AvvS = False
           Dim CarattDaMettereInArray As String = ""
           For i = 0 To TestoCompleto.Length - 1

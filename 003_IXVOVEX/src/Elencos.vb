@@ -20,8 +20,8 @@ Public Class Elencos
             PrintLine(1, "")
             Dim xR As String = ""
             xUSR.cMouse("W")
-            For iRowMain1 As Integer = 0 To xUSR.cANA2.Dt.Rows.Count - 1
-                xUSR.cANA2.Dro = xUSR.cANA2.Dt.Rows(iRowMain1)
+            For xRigo As Integer = 0 To xUSR.cANA2.Dt.Rows.Count - 1
+                xUSR.cANA2.Dro = xUSR.cANA2.Dt.Rows(xRigo)
                 ' PadLeft and PadRight never cut text, so a value longer than its width pushes the
                 ' later columns right. A 60-character name, for example, shifts everything after
                 ' it by 10.
