@@ -151,7 +151,7 @@ Public Class cIO
 
         DatoComune = xUSR.cCOMU.Dro("NatoIl").ToString.Trim
         If xRec_Ana.NatoIL <> DatoComune Then
-            xSt = "DATA DI NASCITA" & Chr(13) & Chr(13) & "COMUNE     " & DatoComune & Chr(13) & "ANAGRAFICA " & xRec_Ana.NatoIL & Chr(13) & Chr(13) & "VUOI RIASSEGNARE?"
+            xSt = "DATA DI NASCITA" & vbCr & vbCr & "COMUNE     " & DatoComune & vbCr & "ANAGRAFICA " & xRec_Ana.NatoIL & vbCr & vbCr & "VUOI RIASSEGNARE?"
             xis = MsgBox(xSt, MsgBoxStyle.YesNo, "Scelta")
             If xis = MsgBoxResult.Yes Then
                 xRec_Ana.NatoIL = DatoComune
@@ -161,7 +161,7 @@ Public Class cIO
         DatoComune = xUSR.cCOMU.Dro("NatoA").ToString.Trim
         DatoComune = xU.CambiaApostrofo(DatoComune)
         If xRec_Ana.NatoA <> DatoComune Then
-            xSt = "NATO A" & Chr(13) & Chr(13) & "COMUNE     " & DatoComune & Chr(13) & "ANAGRAFICA " & xRec_Ana.NatoA & Chr(13) & Chr(13) & "VUOI RIASSEGNARE?"
+            xSt = "NATO A" & vbCr & vbCr & "COMUNE     " & DatoComune & vbCr & "ANAGRAFICA " & xRec_Ana.NatoA & vbCr & vbCr & "VUOI RIASSEGNARE?"
             xis = MsgBox(xSt, MsgBoxStyle.YesNo, "Scelta")
             If xis = MsgBoxResult.Yes Then
                 xRec_Ana.NatoA = DatoComune
@@ -505,7 +505,7 @@ Public Class cIO
                 xValori = New String() {xCodice, xData, xTipoCategoria}
         End Select
 
-        xRisp = MsgBox("CONFERMI DI CANCELLARE? " & Chr(13) & Chr(13) & xDescrCancello, MsgBoxStyle.YesNo, "Scelta")
+        xRisp = MsgBox("CONFERMI DI CANCELLARE? " & vbCr & vbCr & xDescrCancello, MsgBoxStyle.YesNo, "Scelta")
         If xRisp <> MsgBoxResult.Yes Then Return False
 
         If xUSR.Apri_DB(xUSR.Cn, "Movimenti") = False Then Exit Function
@@ -581,7 +581,6 @@ Public Class cIO
         Dim xCampoQta As String = ""  ' Qta
         Dim xQtaCampoQta As Decimal
         Dim xPU As Decimal
-        Dim xTotaleRigo As Decimal
 
         xSqlString = "SELECT NomeScheda, Codice, Descrizione, UM, Qta FROM Schede WHERE NomeScheda = ? ORDER BY NomeScheda_nRiga;"
 
@@ -608,7 +607,6 @@ Public Class cIO
         xCampoQta = ""  ' Qta
         xQtaCampoQta = 0
         xPU = 0
-        xTotaleRigo = 0
 
         For x = 0 To c_SH.Dt.Rows.Count - 1
 
@@ -752,7 +750,6 @@ Public Class cIO
         Dim xSqlString As String = ""
         Dim x As Integer
         Dim xr As Integer
-        Dim xMax As Integer
         Dim xCod() As String
         Dim xQta() As String
         Dim xArray_0 As New ArrayList
@@ -831,10 +828,6 @@ Public Class cIO
         xCampoDescrizione = ""  ' Descrizione
         xCampoUM = ""  ' UM
         xCampoQta = ""  ' Qta
-
-        Dim xPU As Decimal = 0
-        Dim xQtaCampoQta As Decimal = 0
-        Dim xTotaleRigo As Decimal = 0
 
         For x = 0 To c_Scheda_Esiste.Dt.Rows.Count - 1
 
@@ -1244,8 +1237,8 @@ Public Class cIO
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
             Return ""
         End Try
-        xA = CInt(Format(CDate(xDataConversa), "yy").ToString)
-        xM = CInt(Format(CDate(xDataConversa), "MM").ToString)
+        xA = CInt(Format(xDataConversa, "yy"))
+        xM = CInt(Format(xDataConversa, "MM"))
         xS = ""
         xS = "SELECT MAX(VAL(nAutorizzazione)) AS RES FROM Anagrafiche WHERE LEFT(nAutorizzazione, 4) LIKE '" & Format(xA, "00").ToString & Format(xM, "00").ToString & "%';"
 

@@ -14,10 +14,8 @@ Public Class ClaP
     Private Sub StrCn(ByRef xUs As ClaUtili.cUser)
 
         Dim ArrCon(44) As String
-        Dim xr As String = ""
-        Dim w2 As String
+        Dim xUniCL As String
         Dim xUni As String
-        Dim Key As Byte = 0
         Dim nr As Integer = 0
 
         Try
@@ -36,7 +34,6 @@ Public Class ClaP
                     ' Unita is set only when the first line is non-empty. Otherwise it keeps
                     ' the value it had on entry.
                     If ArrCon(0) <> "" Then
-                        Key = 1
                         xUs.Unita = ArrCon(0) + "\"
                     End If
                     nr = nr + 1
@@ -51,10 +48,10 @@ Public Class ClaP
         ' For example, a first line of C:\Dati gives C:\Dati\ASL.dll here and C:\Dati\CL.dll
         ' below.
         xUni = xUs.Unita + "ASL.dll"
-        w2 = xUs.Unita + "CL.dll"
+        xUniCL = xUs.Unita + "CL.dll"
 
         xUs.Cn.ConnectionString = ArrCon(1) + xUni + "'"
-        xUs.CnCL.ConnectionString = ArrCon(2) + w2 + "'"
+        xUs.CnCL.ConnectionString = ArrCon(2) + xUniCL + "'"
 
 
         ' Each connection is tested in its own Try, so a failure on the first still lets the
