@@ -13,13 +13,10 @@ Public Class SupplyPrinter
 
     Private pclaRecAna As New IXVOVEX.ClasRec.cRecANA
     Private pclaRecCat As New IXVOVEX.ClasRec.cRecCategorie
-    Private pclaRecAus As New IXVOVEX.ClasRec.cRecAusili
-    Dim pNR As Integer = 0
     Dim pFlagORIZZONTALE As Boolean = False
 
     Dim pPagina As Integer = 0
     Dim pPagine As Integer = 0
-    Dim pNL As Integer = 0
 
     Dim MyFont As System.Drawing.Font
     Dim MyDoc As New System.Drawing.Printing.PrintDocument
@@ -27,13 +24,13 @@ Public Class SupplyPrinter
     Dim MyLettera As New System.Drawing.Printing.PrintDocument
 
 
-    Dim MemY12 As Integer = 0
+    Dim MemY_Ricevuta As Integer = 0
     Dim MemY As Integer = 0
     ''' <summary>
     ''' Number of receipt rows stored in Mem_Rigo_Nuovo. Its starting value of 24 makes the first
     ''' clear cover the whole array.
     ''' </summary>
-    Dim n12 As Integer = 24
+    Dim nRighiRicevuta As Integer = 24
     Dim Mem_Rigo_Nuovo(24) As String
 
     Dim pGraCar As Integer = 10
@@ -44,7 +41,6 @@ Public Class SupplyPrinter
     Dim MeseAnno(12) As String
     Dim Anno As String = ""
     Dim IntestaFoglio As String = ""
-    Dim MeseAnnoStampa As String = ""
     Dim RiepiloRicevuta As String = ""
     Dim i As Integer = 0
     Dim pnCopie As Integer = 0
@@ -66,7 +62,6 @@ Public Class SupplyPrinter
     ''' </summary>
     Dim LineePerPagina As Integer = 15
     Dim STAMPA_PER As String = ""
-    Dim pDvgScheda As New DataGridView
     Dim pDgvDistr As DataGridView
     Dim cx As Integer = 0
 
@@ -77,9 +72,9 @@ Public Class SupplyPrinter
 
 
     Private Sub AzzeraMemRighe()
-        MemY12 = 0
-        For i12 As Integer = 0 To n12
-            Mem_Rigo_Nuovo(i12) = ""
+        MemY_Ricevuta = 0
+        For xRigo As Integer = 0 To nRighiRicevuta
+            Mem_Rigo_Nuovo(xRigo) = ""
         Next
     End Sub
     ''' <summary>
@@ -88,7 +83,7 @@ Public Class SupplyPrinter
     ''' </summary>
     Private Sub Inizio_Stampa(ByVal sender As Object, ByVal e As PrintEventArgs)
         AzzeraMemRighe()
-        n12 = 0
+        nRighiRicevuta = 0
         RiepiloRicevuta = "Ricevuta di: "
         cx = 0 : Count = 0 : i = 0 : Conta = 1
     End Sub
@@ -253,11 +248,11 @@ Public Class SupplyPrinter
         pListaSH = xListaSH
         pDgvDistr = xcDgvDistr
 
-        ' The clear must run before n12 is set to 0. AzzeraMemRighe clears slots 0 to n12, and n12
-        ' still holds the number of rows stored by the previous form. On the first call it clears
-        ' all 25 slots, because n12 starts at 24.
+        ' The clear must run before nRighiRicevuta is set to 0. AzzeraMemRighe clears slots 0 to
+        ' nRighiRicevuta, and nRighiRicevuta still holds the number of rows stored by the previous
+        ' form. On the first call it clears all 25 slots, because nRighiRicevuta starts at 24.
         AzzeraMemRighe()
-        n12 = 0
+        nRighiRicevuta = 0
         RiepiloRicevuta = "Ricevuta di: "
 
         pStampa_Ricevuta_SN = xStampa_Ricevuta_SN
@@ -575,7 +570,6 @@ Public Class SupplyPrinter
         y = y + 20
 
         MyFont = New System.Drawing.Font("Lucida Console", pGraCar, FontStyle.Bold)
-        Riga_A = 150
         Riga_A = 150 : xX = -50
         ' Catheter forms carry an extra periodicity line, so the table and everything below move
         ' 30 down.
@@ -670,7 +664,7 @@ Public Class SupplyPrinter
         If i > NR Then
             While cx < Copie_da_stampare
                 pPagina = cx
-                pPagine = pnCopie.ToString
+                pPagine = pnCopie
                 Count = 0 : i = 0
                 e.HasMorePages = True
                 cx += 1
@@ -686,9 +680,7 @@ Public Class SupplyPrinter
         Dim xY As Single
         Dim x As Single = 0
         Dim y As Single = 0, yy As Integer = 0, xOriz As Integer = 0, Riga_A As Integer = 0
-        Dim RigaINI As Single = 0
         Dim xY2 As Single = 0
-        Dim xRigStampa As Single = 0
         xY = 17 : xY2 = 15
         Dim x2 As Integer
         Dim y2 As Integer
@@ -966,14 +958,14 @@ Public Class SupplyPrinter
             End If
 
             ' Receipt rows start 10 below the height of the last item row drawn and step down by
-            ' 10 each. MemY12 keeps its value across pages, so the rows continue rather than
+            ' 10 each. MemY_Ricevuta keeps its value across pages, so the rows continue rather than
             ' restart.
-            If MemY12 = 0 Then MemY12 = MemY + 10
+            If MemY_Ricevuta = 0 Then MemY_Ricevuta = MemY + 10
             For yy = 0 To 12
                 If Mem_Rigo_Nuovo(yy).Trim <> "" Then
                     MyFont = New System.Drawing.Font("Lucida Console", 8, FontStyle.Bold)
-                    e.Graphics.DrawString(Mem_Rigo_Nuovo(yy), MyFont, Brushes.Black, 22, MemY12, New StringFormat)
-                    MemY12 = MemY12 + 10
+                    e.Graphics.DrawString(Mem_Rigo_Nuovo(yy), MyFont, Brushes.Black, 22, MemY_Ricevuta, New StringFormat)
+                    MemY_Ricevuta = MemY_Ricevuta + 10
                 End If
             Next
 
@@ -1147,9 +1139,9 @@ Public Class SupplyPrinter
                                 ' padded to 10, then the four-character year. The receipt page
                                 ' lists these rows. The array grows to hold them all, and the
                                 ' receipt prints only slots 0 to 12.
-                                If n12 > UBound(Mem_Rigo_Nuovo) Then ReDim Preserve Mem_Rigo_Nuovo(n12)
-                                Mem_Rigo_Nuovo(n12) = xRiga_Parte_Tot & "  -  " & Mid(MeseAnno(cx), 1, MeseAnno(cx).Length - 4).PadRight(10) & Mid(MeseAnno(cx), MeseAnno(cx).Length - 3, 4)
-                                n12 += 1
+                                If nRighiRicevuta > UBound(Mem_Rigo_Nuovo) Then ReDim Preserve Mem_Rigo_Nuovo(nRighiRicevuta)
+                                Mem_Rigo_Nuovo(nRighiRicevuta) = xRiga_Parte_Tot & "  -  " & Mid(MeseAnno(cx), 1, MeseAnno(cx).Length - 4).PadRight(10) & Mid(MeseAnno(cx), MeseAnno(cx).Length - 3, 4)
+                                nRighiRicevuta += 1
 
                             End If
 
@@ -1210,7 +1202,7 @@ Public Class SupplyPrinter
         If i > NR Then
             While cx < Copie_da_stampare
                 pPagina = cx
-                pPagine = pnCopie.ToString
+                pPagine = pnCopie
                 Count = 0 : i = 0
                 e.HasMorePages = True
                 cx += 1

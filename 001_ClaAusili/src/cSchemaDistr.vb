@@ -2,7 +2,6 @@ Option Compare Text
 Imports OleDb
 Public Class cSchemaDistr
     Dim SQL As String = ""
-    Dim VV As Char = ChrW(39)
 
     Public Function SeEsisteVediSchemaDistributivo(ByRef xCnDISTR As OleDbConnection, ByRef xCodice As String, ByRef xQta As String) As String
         Dim vSeEsiste As Boolean = False
@@ -10,8 +9,8 @@ Public Class cSchemaDistr
         ' The key is the code followed directly by the quantity, so "ABC" and "10" become "ABC10".
         SQL = "SELECT * FROM Tab_Distributivo WHERE CodFarmaco_TQta = ?;"
         Try
-            ' Zero is ConnectionState.Closed. The connection is left open afterwards.
-            If xCnDISTR.State = 0 Then xCnDISTR.Open()
+            ' The connection is left open afterwards.
+            If xCnDISTR.State = ConnectionState.Closed Then xCnDISTR.Open()
         Catch ex As Exception
             MsgBox("Apertura file fallita!", MsgBoxStyle.Critical, "Errore")
             Return ""
