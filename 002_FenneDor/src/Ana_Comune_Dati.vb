@@ -45,14 +45,14 @@ Public Class Ana_Comune_Dati
     End Sub
 
     Private Sub Txt_Ricerca_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Ricerca.KeyDown
-        Dim ll As Byte
+        Dim xOrdine_n_Autoriz As Byte
         Select Case e.KeyCode
             Case Keys.Down
                 e.SuppressKeyPress = True
                 Ricerca_Dati_Comune(Txt_Ricerca.Text)
-                ll = 0
-                If Ch_Ord_N_Autoriz.Checked = True Then ll = 1
-                Ricerca_Dati(Txt_Ricerca.Text, ll)
+                xOrdine_n_Autoriz = 0
+                If Ch_Ord_N_Autoriz.Checked = True Then xOrdine_n_Autoriz = 1
+                Ricerca_Dati(Txt_Ricerca.Text, xOrdine_n_Autoriz)
         End Select
     End Sub
     Private Sub Ricerca_Dati_Comune(ByRef xRicerca As String)
@@ -216,7 +216,7 @@ Public Class Ana_Comune_Dati
 
             ' Z+2 is the 1-based number of the second row of the pair. For example, Z = 0 compares
             ' rows 1 and 2 and shows "al Rigo 2".
-            Label_Doppione.Text = CF1 & " - " & CF2 & "  al Rigo  " & (Z + 1 + 1).ToString
+            Label_Doppione.Text = CF1 & " - " & CF2 & "  al Rigo  " & (Z + 2).ToString
             Label_Doppione.Refresh()
 
             ' The stored index is the 0-based row of the first copy, padded to 7 characters after

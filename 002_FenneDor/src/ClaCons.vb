@@ -28,12 +28,11 @@ Public Class ClaCons
         ' With no incontinence rows the bounds are not parsed here; the catheter section parses
         ' its own.
         If c.Dt.Rows.Count <= 0 Then GoTo CATETER
-        Dim LaDa As Date = Nothing
         Dim LaA As Date = Nothing
-        ' LaA gets the start of the range and LaDa the end. The test below therefore needs start
-        ' no later than end, or nothing matches.
-        LaA = CDate(xData_da)
-        LaDa = CDate(xData_a)
+        Dim LaDa As Date = Nothing
+        ' The test below needs the start of the range no later than its end, or nothing matches.
+        LaDa = CDate(xData_da)
+        LaA = CDate(xData_a)
         Dim dBuffer As Date = Nothing
         xLista.Items.Add("")
         xLista.Items.Add("   LISTA INCONTINENTI IN SCADENZA")
@@ -54,7 +53,7 @@ Public Class ClaCons
             End Try
 
             ' Both ends are inclusive, so a date equal to either bound is listed.
-            If dBuffer >= LaA And dBuffer <= LaDa Then
+            If dBuffer >= LaDa And dBuffer <= LaA Then
                 xLista.Items.Add(c.Dro("CodiceFiscale").ToString & " - " & Space(12) & " Nato   " & c.Dro("NatoIL").ToString & " " & c.Dro("Nominativo").ToString)
                 xLista.Items.Add(Space(21) & UCase("VALIDITà ") & Data)
             End If
@@ -69,12 +68,12 @@ CATETER:
         ' the list.
         If xUSR.Read_DTT_01(c, xUSR.Cn, xUSR.Sql2, 1, "Anagrafiche") = 0 Then c.DDisponi(c) : Exit Sub
         If c.Dt.Rows.Count <= 0 Then GoTo FINE
-        Dim LaDa_sesat As Date = Nothing
         Dim LaA_sesat As Date = Nothing
+        Dim LaDa_sesat As Date = Nothing
         ' Parsed again because the GoTo can jump past the earlier assignments, which would leave
         ' those bounds unset.
-        LaA_sesat = CDate(xData_da)
-        LaDa_sesat = CDate(xData_a)
+        LaDa_sesat = CDate(xData_da)
+        LaA_sesat = CDate(xData_a)
         Dim dBuffer_sesat As Date = Nothing
         xLista.Items.Add("")
         xLista.Items.Add("   LISTA CATETERI E STOMIE IN SCADENZA")
@@ -94,7 +93,7 @@ CATETER:
                 dBuffer_sesat = Nothing
             End Try
 
-            If dBuffer_sesat >= LaA_sesat And dBuffer_sesat <= LaDa_sesat Then
+            If dBuffer_sesat >= LaDa_sesat And dBuffer_sesat <= LaA_sesat Then
                 xLista.Items.Add(c.Dro("CodiceFiscale").ToString & " - " & Space(12) & " Nato   " & c.Dro("NatoIL").ToString & " " & c.Dro("Nominativo").ToString)
                 xLista.Items.Add(Space(21) & UCase("VALIDITà ") & Data_sesat)
             End If

@@ -7,10 +7,6 @@ Imports IXVOVEX
 Module Modulo
     Public User As New IXVOVEX.ClaUtili.cUser
     Public ClaU As New IXVOVEX.ClaUtili
-    ''' <summary>
-    ''' One double-quote character.
-    ''' </summary>
-    Public VV As String = CStr(Convert.ToChar(34))
     Public ClaRisultato As New Ris
     Public NomeTabella As String = ""
     Public CampoRicerca As String = ""

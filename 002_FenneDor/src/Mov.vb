@@ -1,5 +1,4 @@
 Imports System
-Imports System.Data.Odbc
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -82,8 +81,8 @@ Public Class Mov
 
     Private Sub Butt_Aggiorno_Click(sender As System.Object, e As System.EventArgs) Handles Butt_Aggiorno.Click
         Dim k As Integer = MsgBox("Vuoi fare l'aggiornamento?", MsgBoxStyle.YesNo, "Scelta")
-        ' 6 is the Yes answer. Any other answer leaves the database untouched.
-        If k <> 6 Then Return
+        ' Any answer but Yes leaves the database untouched.
+        If k <> MsgBoxResult.Yes Then Return
         ClaU.Update_Dt_Changes(cMOV2, User.Cn, "Movimenti", 1)
     End Sub
 
@@ -107,7 +106,7 @@ Public Class Mov
 
     Private Sub Butt_Cancella_Click(ByVal sender As System.Object, e As System.EventArgs) Handles Butt_Cancella.Click
         Dim k As Integer = MsgBox("Vuoi Cancellare i movimenti?", MsgBoxStyle.YesNo, "Scelta")
-        If k <> 6 Then Return
+        If k <> MsgBoxResult.Yes Then Return
         ' Only the date range is passed, not the tax code or day filter. The rows on screen stay
         ' until the next read.
         If claIO.Cancella_Movimenti(cMOV2, User, "7", dDataDa.Text, dDataA.Text) = False Then Return

@@ -99,7 +99,7 @@ Public Class RicercaConti
         DgV.Refresh()
     End Sub
 
-    Private Sub DgVCON_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgV.CellDoubleClick
+    Private Sub DgV_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgV.CellDoubleClick
         RestituisciRisultato_Chiudo()
     End Sub
     Private Sub RestituisciRisultato_Chiudo()
@@ -116,7 +116,7 @@ Public Class RicercaConti
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub DgVCON_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DgV.KeyDown
+    Private Sub DgV_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DgV.KeyDown
         Dim KeyCode As Keys = e.KeyCode
         Select Case KeyCode
             Case Keys.Enter

@@ -1,7 +1,5 @@
 Imports IXVOVEX
 Imports OleDb
-Imports System.Data.SqlClient
-Imports System.Globalization.CultureInfo
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -103,12 +101,6 @@ Partial Public Class Statistica
     Friend WithEvents Label_Diabetici_uff As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents ProgBar1 As System.Windows.Forms.ProgressBar
-
-    ''' <summary>
-    ''' Dim at class level declares a private field. It starts at 0 for every new form instance and
-    ''' keeps its value between calls on the same form.
-    ''' </summary>
-    Dim J As Integer = 0
 
     ''' <summary>
     ''' One command object per form, created by the field initializer before the constructor body

@@ -46,7 +46,6 @@ Partial Public Class Statistica
         'Calcola il totale dei movimenti
         Dim SelStr As String = ""
         SelStr = "SELECT COUNT(Codice) AS Numero FROM Movimenti;"
-        Dim ClaU As New IXVOVEX.ClaUtili
         Label_Tot_MovV.Text = ClaU.Leggo_SQL_Int(User, SelStr)
         Me.Label_Tot_MovV.Refresh()
     End Sub
@@ -135,8 +134,8 @@ Partial Public Class Statistica
     End Sub
 
     Private Sub AvanzaProgBar(ByRef xProgBar As ProgressBar, ByVal xvalore As Integer)
-        ProgBar1.Value = xvalore
-        ProgBar1.Refresh()
+        xProgBar.Value = xvalore
+        xProgBar.Refresh()
     End Sub
 
     Private Sub Calcola_utenti_periodo()

@@ -35,21 +35,21 @@ Partial Public Class Statistica
     ''' </summary>
     Private Sub Carica_ComboAnno()
 
-        Dim Annetto As Integer = Date.Today.Year
+        Dim xAnno As Integer = Date.Today.Year
 
         ComboAnno.Items.Clear()
 
-        ComboAnno.Items.Add(Annetto.ToString)
-        Annetto -= 1
-        ComboAnno.Items.Add(Annetto.ToString)
-        Annetto -= 1
-        ComboAnno.Items.Add(Annetto.ToString)
-        Annetto -= 1
-        ComboAnno.Items.Add(Annetto.ToString)
-        Annetto -= 1
-        ComboAnno.Items.Add(Annetto.ToString)
-        Annetto -= 1
-        ComboAnno.Items.Add(Annetto.ToString)
+        ComboAnno.Items.Add(xAnno.ToString)
+        xAnno -= 1
+        ComboAnno.Items.Add(xAnno.ToString)
+        xAnno -= 1
+        ComboAnno.Items.Add(xAnno.ToString)
+        xAnno -= 1
+        ComboAnno.Items.Add(xAnno.ToString)
+        xAnno -= 1
+        ComboAnno.Items.Add(xAnno.ToString)
+        xAnno -= 1
+        ComboAnno.Items.Add(xAnno.ToString)
 
     End Sub
 
