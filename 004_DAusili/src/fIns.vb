@@ -1,15 +1,5 @@
 Imports IXVOVEX.ClaUtili
-Imports IXVOVEX.ClaDB
-Imports IXVOVEX.ClaGlobal
 Imports ClaAusili
-Imports System.Security.Cryptography
-Imports System
-Imports System.Data.SqlClient
-
-Imports System.Threading
-Imports System.ComponentModel
-Imports System.Data.Common
-Imports System.Drawing.Printing
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class fIns
@@ -121,35 +111,8 @@ Partial Public Class fIns
     Dim ClaU As New IXVOVEX.ClaUtili
     Dim claIO As New IXVOVEX.cIO
     ''' <summary>
-    ''' The As String clause covers both Comodo_CAT and Comodo; only Col is Int32, and it starts at
-    ''' 0.
-    ''' </summary>
-    Dim Comodo_CAT, Comodo As String, Col As Int32
-    ''' <summary>
-    ''' A Date field cannot be Nothing; until assigned it holds Date.MinValue, which compares as
-    ''' earlier than any real date.
-    ''' </summary>
-    Dim cData As Date
-    ''' <summary>
-    ''' One As String clause types all five names as String; each starts as Nothing, so member calls
-    ''' such as Length or Trim throw until a value is assigned.
-    ''' </summary>
-    Dim TipoPatologia, a1, a2, a3, a4 As String
-    ''' <summary>
-    ''' Declared without bounds, so the array is Nothing until ReDim; a ReDim without Preserve also
-    ''' discards every value already stored, so resizing between fills loses the earlier quantities.
-    ''' </summary>
-    Dim Qta_Distr() As Integer
-    ''' <summary>
     ''' Una_Volta starts as False and Ora as Nothing.
     ''' </summary>
     Dim Ora As String, Una_Volta As Boolean
-    Dim Greco As String
-    ''' <summary>
-    ''' The As String clause applies to all four names, so each is a String array; none is sized
-    ''' here, so each stays Nothing until assigned or sized with ReDim, and indexing it or reading
-    ''' Length before then throws NullReferenceException.
-    ''' </summary>
-    Dim bNum1(), bNum2(), bNum3(), bNum() As String
 
 End Class

@@ -47,7 +47,7 @@ Partial Public Class fIns
         USR.Conta = 0
         PanelBase.Visible = True
 
-        Dim X As New cla_01
+        Dim X As New ClaVideo
         Call X.ImpostaDataOdierna(dData_Mov, dData_Emissione, dDataScomparso, LabelMesePartenza)
         Call X.VideoGrandezzaPannelli(PanelBase, PanelUtente, PanelSchedaUtente, PanelAusili, PanelTotali)
         Call ClaU.ListaInizioFornitura(ComboInizioFornitura)

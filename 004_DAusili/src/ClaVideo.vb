@@ -2,7 +2,7 @@
 ''' Screen set-up of fIns: today's dates and month, the five panels on one spot, the sizes of the
 ''' panels and grids that the designer only places.
 ''' </summary>
-Public Class cla_01
+Public Class ClaVideo
 
     Public Sub ImpostaDataOdierna(ByRef xData_Mov As DateTimePicker, ByRef xData_Emissione As DateTimePicker, ByRef xDataScomparso As DateTimePicker, ByRef xLabelMesePartenza As Label)
         xData_Mov.Value = Date.Today
