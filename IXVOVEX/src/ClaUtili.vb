@@ -8,7 +8,6 @@ Public Class ClaUtili
     Public Conta As Integer = 0
     Public Sql2 As String = ""
     Public Sql3 As String = ""
-    Private Apostrofo As String = Convert.ToChar(96)
     Public Incolla As String = ""
 
     Public Distretto As Object = "CALTANISSETTA"
